@@ -1,0 +1,49 @@
+Partial Class Form3
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button20 As System.Windows.Forms.Button
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents MergeCode As System.Windows.Forms.TextBox
+    Friend WithEvents p1 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents p2 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents p3 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents p4 As System.Windows.Forms.MaskedTextBox
+    Friend WithEvents apptimer As System.Windows.Forms.Timer
+    Friend WithEvents bigpic As System.Windows.Forms.PictureBox
+    Friend WithEvents TextBox16 As System.Windows.Forms.TextBox
+    Friend WithEvents PamPanel As System.Windows.Forms.Panel
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents StartCricketToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer15Min As System.Windows.Forms.Timer
+    Friend WithEvents EmailPush As System.Windows.Forms.Button
+    Friend WithEvents getcricketPush As System.Windows.Forms.Button
+    Friend WithEvents UpdateYourSoftwareToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditCustomLastResultsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents helpPush As System.Windows.Forms.Button
+    Friend WithEvents PrintThisContactToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents hang1 As System.Windows.Forms.Button
+    Friend WithEvents hang2 As System.Windows.Forms.Button
+    Friend WithEvents hang3 As System.Windows.Forms.Button
+    Friend WithEvents hang4 As System.Windows.Forms.Button
+    Friend WithEvents smallpic As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents searchwith As System.Windows.Forms.ComboBox
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents recNum As System.Windows.Forms.TextBox
+    Friend WithEvents ExportDataInGridToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button23 As System.Windows.Forms.Button
+    Friend WithEvents CBPanel As System.Windows.Forms.Panel
+    Friend WithEvents AppLabel As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents StartPanel As System.Windows.Forms.Panel
+    Friend WithEvents ChooseaListPush As System.Windows.Forms.Button
+    Friend WithEvents BuildListPush As System.Windows.Forms.Button
+    Friend WithEvents RenameOrDeleteAListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents updatelabel As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Button26 As System.Windows.Forms.Button
+End Class
