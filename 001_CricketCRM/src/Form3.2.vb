@@ -17,7 +17,7 @@ Partial Public Class Form3
     ''' Neither Enabled nor Interval is set, so it stays off until code starts it and then ticks at
     ''' the default 100 ms.
     ''' </summary>
-    Private WithEvents refreshscreen As System.Windows.Forms.Timer
+    Friend WithEvents refreshscreen As System.Windows.Forms.Timer
     Private WithEvents Button2 As System.Windows.Forms.Button
     Private WithEvents Button3 As System.Windows.Forms.Button
     Private WithEvents Button22 As System.Windows.Forms.Button
