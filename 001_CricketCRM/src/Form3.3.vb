@@ -582,9 +582,9 @@ Partial Public Class Form3
         Dim i As Integer
         Dim curRow As DataGridViewRow
         i = DataGridView1.CurrentRow.Index + 1
-        ' When the current row is the last grid row, no record is loaded and the form stays on the
-        ' record already shown.
-        If i = DataGridView1.RowCount Then
+        ' When the current row is the last record (the grid's new-record row follows it), no record
+        ' is loaded and the form stays on the record already shown.
+        If i >= DataGridView1.RowCount - 1 Then
             curRow = DataGridView1.Rows(-1)
 
         Else

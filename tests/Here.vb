@@ -1,0 +1,112 @@
+Imports Mono.Data.Sqlite
+
+''' <summary>
+''' C:\ for the tests: a fresh folder that "c:" in the working folder links to, laid out as the start
+''' script lays out /powerdialer, with a contact list made from the shipped schema.
+''' </summary>
+Module Here
+    Public ReadOnly Root As String = MakeRoot()
+    Public Const Ini As String = "c:\powerdialer\bin\csvcrm.ini"
+    Public Const List As String = "c:\powerdialer\datalists\contacts.mdb"
+
+    Private Function MakeRoot() As String
+        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "crm-" & Guid.NewGuid().ToString("N"))
+        Dim data As String = IO.Path.GetFullPath(IO.Path.Combine(AppContext.BaseDirectory, "../../../../001_CricketCRM/data"))
+        For Each folder As String In {"bin", "clicktocall", "datalists", "logs", "apps"}
+            IO.Directory.CreateDirectory(dir & "/powerdialer/" & folder)
+        Next
+        For Each name As String In {"searchlist.txt", "lastresult.txt", "lastresultbuttons.txt", "contact1.sql"}
+            IO.File.Copy(data & "/" & name, dir & "/powerdialer/bin/" & name)
+        Next
+        Process.Start("ln", "-sfn " & dir & " c:").WaitForExit()
+        Return dir
+    End Function
+
+    ''' <summary>A new list holding these contacts (FIRSTNAME, LASTNAME, PHONE1, LASTRESULT, MERGECODES), made the active list.</summary>
+    Public Sub NewList(ParamArray contacts()() As String)
+        Dim path As String = Root & "/powerdialer/datalists/contacts.mdb"
+        IO.File.Delete(path)
+        Using cn As New SqliteConnection("Data Source=" & path)
+            cn.Open()
+            Sql(cn, IO.File.ReadAllText(Root & "/powerdialer/bin/contact1.sql"))
+            For Each c As String() In contacts
+                Sql(cn, "Insert into contact1 (FIRSTNAME, LASTNAME, PHONE1, LASTRESULT, MERGECODES) values (?, ?, ?, ?, ?)", c)
+            Next
+        End Using
+        IO.File.WriteAllText(Root & "/powerdialer/bin/csvcrm.ini", "[System]" & vbLf & "activelist=" & List & vbLf)
+    End Sub
+
+    ''' <summary>Rows of the active list for a query.</summary>
+    Public Function Rows(ByVal query As String) As DataTable
+        Dim table As New DataTable()
+        Using cn As New SqliteConnection("Data Source=" & Root & "/powerdialer/datalists/contacts.mdb")
+            cn.Open()
+            Using cmd As New SqliteCommand(query, cn)
+                table.Load(cmd.ExecuteReader())
+            End Using
+        End Using
+        Return table
+    End Function
+
+    Private Sub Sql(ByVal cn As SqliteConnection, ByVal text As String, ParamArray values() As String)
+        Using cmd As New SqliteCommand(text, cn)
+            For Each v As String In values
+                cmd.Parameters.Add(New SqliteParameter() With {.Value = v})
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>Runs the window's messages and timers for the given time.</summary>
+    Public Sub Pump(Optional ByVal ms As Integer = 400)
+        Dim until As Date = Now.AddMilliseconds(ms)
+        While Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    ''' <summary>The main window as the program starts it (its default instance), shown on a new list.</summary>
+    Public Function StartMain(ParamArray contacts()() As String) As Form3
+        NewList(contacts)
+        Dim main As Form3 = ProgramForms().Form3
+        main.Show()
+        Pump(800)
+        Return main
+    End Function
+
+    ''' <summary>The program's default form instances (My.Forms), as its own code reaches them.</summary>
+    Public Function ProgramForms() As Global.CricketCRM.My.MyProject.MyForms
+        Return Global.CricketCRM.My.MyProject.Forms
+    End Function
+
+    ''' <summary>A control of a form by its name, Private ones too.</summary>
+    Public Function Find(ByVal form As Form, ByVal name As String) As Object
+        Return form.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(form)
+    End Function
+
+    ''' <summary>
+    ''' Runs an action while each message box it opens is answered with the button named, and returns
+    ''' the messages shown.
+    ''' </summary>
+    Public Function Answering(ByVal answer As String, ByVal action As Action) As List(Of String)
+        Dim shown As New List(Of String)
+        Dim watch As New Timer() With {.Interval = 50}
+        AddHandler watch.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If f.GetType().Name = "MessageBoxForm" Then
+                                           shown.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)))
+                                           Dim button = f.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = answer)
+                                           button.PerformClick()
+                                       End If
+                                   Next
+                               End Sub
+        watch.Start()
+        Try
+            action()
+        Finally
+            watch.Stop()
+        End Try
+        Return shown
+    End Function
+End Module
