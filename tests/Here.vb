@@ -22,7 +22,10 @@ Module Here
         Return dir
     End Function
 
-    ''' <summary>A new list holding these contacts (FIRSTNAME, LASTNAME, PHONE1, LASTRESULT, MERGECODES), made the active list.</summary>
+    ''' <summary>The columns, in order, that a contact given to NewList fills (as many as it has values).</summary>
+    Private ReadOnly Columns() As String = {"FIRSTNAME", "LASTNAME", "PHONE1", "LASTRESULT", "MERGECODES", "CREATEAT", "CREATEBY", "CREATEON", "LASTDATE", "LASTTIME"}
+
+    ''' <summary>A new list holding these contacts (see Columns), made the active list.</summary>
     Public Sub NewList(ParamArray contacts()() As String)
         Dim path As String = Root & "/powerdialer/datalists/contacts.mdb"
         IO.File.Delete(path)
@@ -30,7 +33,7 @@ Module Here
             cn.Open()
             Sql(cn, IO.File.ReadAllText(Root & "/powerdialer/bin/contact1.sql"))
             For Each c As String() In contacts
-                Sql(cn, "Insert into contact1 (FIRSTNAME, LASTNAME, PHONE1, LASTRESULT, MERGECODES) values (?, ?, ?, ?, ?)", c)
+                Sql(cn, "Insert into contact1 (" & String.Join(",", Columns.Take(c.Length)) & ") values (" & String.Join(",", c.Select(Function(v) "?")) & ")", c)
             Next
         End Using
         IO.File.WriteAllText(Root & "/powerdialer/bin/csvcrm.ini", "[System]" & vbLf & "activelist=" & List & vbLf)
@@ -85,6 +88,33 @@ Module Here
         Return form.GetType().GetProperty(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(form)
     End Function
 
+    ''' <summary>Runs an action while the file dialog it opens is answered with this file name.</summary>
+    Public Sub Choosing(ByVal fileName As String, ByVal action As Action)
+        Dim watch As New Timer() With {.Interval = 100}
+        AddHandler watch.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If f.GetType().Name = "DialogForm" Then
+                                           watch.Stop()
+                                           f.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = fileName
+                                           f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                                       End If
+                                   Next
+                               End Sub
+        watch.Start()
+        action()
+    End Sub
+
+    ''' <summary>Clicks a row of the grid as the agent does.</summary>
+    Public Sub ClickRow(ByVal main As Form3, ByVal row As Integer)
+        main.DataGridView1.CurrentCell = main.DataGridView1.Rows(row).Cells(0)
+        main.GetType().GetMethod("DataGridView1_CellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(main, {main.DataGridView1, New DataGridViewCellEventArgs(0, row)})
+    End Sub
+
+    ''' <summary>The values of a column of the grid's rows.</summary>
+    Public Function Shown(ByVal main As Form3, ByVal column As String) As List(Of String)
+        Return main.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(column).Value)).ToList()
+    End Function
+
     ''' <summary>
     ''' Runs an action while each message box it opens is answered with the button named, and returns
     ''' the messages shown.
@@ -110,3 +140,15 @@ Module Here
         Return shown
     End Function
 End Module
+
+''' <summary>A test on the main window: every window it opened is closed after it.</summary>
+Public MustInherit Class OnMainWindow
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+        ProgramForms().Form3.Dispose()
+    End Sub
+End Class

@@ -1,11 +1,7 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class StartTests
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        ProgramForms().Form3.Dispose()
-    End Sub
+    Inherits OnMainWindow
 
     <Fact>
     Public Sub StartShowsTheActiveList()
@@ -38,7 +34,6 @@ Public Class StartTests
         Dim shown = Answering("OK", Sub() ProgramForms().Form1.Button1.PerformClick())
         Assert.Equal({"Type the new contact's details before saving."}, shown)
         Assert.Equal(0, Rows("Select * from contact1").Rows.Count)
-        ProgramForms().Form1.Dispose()
     End Sub
 
     <Fact>

@@ -41,6 +41,7 @@ Partial Public Class Form3
             Exit Sub
 
         End Try
+        StartPanel.Visible = False
 
         ' One is taken off the grid's RowCount. For example, 120 grid rows are reported as 119
         ' records.
