@@ -97,7 +97,7 @@ Partial Public Class Form3
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         TabControl1.SelectTab(0)
         Timer1.Enabled = True
 
@@ -120,7 +120,7 @@ Partial Public Class Form3
         Button8.Enabled = True
     End Sub
 
-    Private Sub DateTimePicker1_ValueChanged(sender As Object, e As EventArgs) Handles DateTimePicker1.ValueChanged
+    Private Sub DateTimePicker1_ValueChanged(sender As Object, e As EventArgs) Handles DateTimePicker1.ValueChanged, HR.SelectedIndexChanged
         MergeCode.Text = DateTimePicker1.Value.ToString("MMdd")
         LastDatetxt.Text = DateTimePicker1.Value.ToString("MM/dd/yyyy")
         CALLBACK.Text = DateTimePicker1.Value.ToString("MMddyy") & LASTRESULT.Text

@@ -423,7 +423,7 @@ Private Sub ChooseAListToolStripMenuItem_Click(ByVal sender As System.Object, By
 
     End Sub
 
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click, ExportDataInGridToolStripMenuItem.Click
         Dim columns() As String = DataGridView1.Columns.Cast(Of DataGridViewColumn)() _
     .Select(Function(column) column.Name).ToArray()
 

@@ -1,0 +1,176 @@
+Imports System.Data.OleDb
+
+Partial Public Class Form3
+    Inherits System.Windows.Forms.Form
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If LASTRESULT.Text = "" Then
+            MsgBox("You must choose a LASTRESULT to save this record.", MsgBoxStyle.Information, "Choose a LASTRESULT option")
+            Exit Sub
+        End If
+        Try
+            Dim oleConnection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + dataBase)
+            ' The fields Button8 writes, but MERGECODES: the record keeps its call back as it is.
+            Dim sqlcommand2 As New OleDbCommand("Update Contact1 set COMPANY=?, FIRSTNAME=?,LASTNAME=?,CONTACT=?,TITLE=?,WEBSITE=?,PHONE1=?,PHONE2=?,PHONE3=?,FAX=?,EMAIL=?,ADDRESS1=?,CITY=?,STATE=?,ZIP=?,ACCOUNTNO=?,LASTRESULT=?,NOTES=?,USER1=?,USER2=?,USER3=?,USER4=?,USER5=?,USER6=?,AGENT=?,USER7=?,USER8=?,USER9=?,USER10=?,CREATEAT=?,LASTDATE=?,LASTTIME=?,STATUS='A',CREATEBY=?,CREATEON=? where RECORDID=?", oleConnection)
+            For Each fieldValue As String In New String() {TextBox2.Text, TextBox3.Text, TextBox4.Text, TextBox5.Text, TextBox6.Text, TextBox7.Text, TextBox8.Text, TextBox9.Text, TextBox10.Text, TextBox11.Text, TextBox12.Text, TextBox13.Text, TextBox14.Text, TextBox15.Text, ZIP.Text, ACCNUM.Text, LASTRESULT.Text, Notes.Text, TextBox17.Text, TextBox18.Text, TextBox19.Text, TextBox20.Text, TextBox21.Text, TextBox22.Text, AgentTxT.Text, TextBox23.Text, TextBox24.Text, TextBox25.Text, TextBox26.Text, CALLBACK.Text, LastDatetxt.Text, LastTimetxt.Text, createby.Text, createon.Text}
+                sqlcommand2.Parameters.AddWithValue("?", fieldValue)
+            Next
+            sqlcommand2.Parameters.AddWithValue("?", CInt(myid))
+            oleConnection.Open()
+            sqlcommand2.ExecuteNonQuery()
+            oleConnection.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
+        ' As after Button8, the search reruns so the grid shows the saved record.
+        If TextBox1.Text > " " Then
+            Button1.PerformClick()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Lists the records whose call back (MERGECODES, MMddHHmm) lies from first to last, the way
+    ''' Button20 lists one day's: the grid, the call back list, and the no-call-backs panel at zero.
+    ''' </summary>
+    Private Sub ListCallBacks(ByVal first As String, ByVal last As String, ByVal none As String)
+        Try
+            DataGridView1.DataSource = CallBacksBetween(first, last)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+        recCount.Text = DataGridView1.RowCount - 1
+        recCount1.Text = "Record: 1 of " & recCount.Text
+        Button5.PerformClick()
+        Panel1.Visible = False
+        If recCount.Text = "0" Then
+            Label1.Text = none
+            nocallbacktimer.Enabled = True
+            NOcallsPanel.Visible = True
+            Exit Sub
+        End If
+        ComboBox1.Items.Clear()
+        ComboBox1.Text = ""
+        For Each row As DataGridViewRow In DataGridView1.Rows
+            If Not row.IsNewRow Then
+                ComboBox1.Items.Add(row.Cells(51).Value.ToString & " " & row.Cells(52).Value.ToString & " " & row.Cells(2).Value.ToString & " " & row.Cells(3).Value.ToString & " " & row.Cells(4).Value.ToString & " (" & row.Cells(6).Value.ToString & ") " & row.Cells(0).Value.ToString)
+            End If
+        Next
+        DataGridView1.Sort(DataGridView1.Columns(44), System.ComponentModel.ListSortDirection.Ascending)
+        CBPanel.Visible = True
+        ComboBox1.Visible = True
+        printapps.Visible = True
+        Button23.Visible = True
+    End Sub
+
+    ''' <summary>The records whose MERGECODES lies from first to last.</summary>
+    Private Function CallBacksBetween(ByVal first As String, ByVal last As String) As DataTable
+        Dim oleConnection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + dataBase)
+        Dim oleDataAdapter As New OleDbDataAdapter("Select * from contact1 where MERGECODES >= ? and MERGECODES <= ?", oleConnection)
+        oleDataAdapter.SelectCommand.Parameters.AddWithValue("?", first)
+        oleDataAdapter.SelectCommand.Parameters.AddWithValue("?", last)
+        Dim oleDataTable As New DataTable()
+        oleConnection.Open()
+        oleDataAdapter.Fill(oleDataTable)
+        oleConnection.Close()
+        Return oleDataTable
+    End Function
+
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
+        Dim mm As String = Date.Now.ToString("MM")
+        ListCallBacks(mm & "000000", mm & "999999", "You have NO CALL BACKS this month.")
+    End Sub
+
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
+        Dim mm As String = Date.Now.AddMonths(1).ToString("MM")
+        ListCallBacks(mm & "000000", mm & "999999", "You have NO CALL BACKS next month.")
+    End Sub
+
+    Private Sub ViewAllCallBacksToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewAllCallBacksToolStripMenuItem.Click
+        ListCallBacks("0", "99999999", "You have NO CALL BACKS.")
+    End Sub
+
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
+        CBPanel.Visible = False
+        ComboBox1.Visible = False
+        printapps.Visible = False
+        Button23.Visible = False
+    End Sub
+
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        ' Each entry ends with the record's RECORDID.
+        Dim id As String = ComboBox1.Text.Substring(ComboBox1.Text.LastIndexOf(" ") + 1)
+        For Each row As DataGridViewRow In DataGridView1.Rows
+            If Not row.IsNewRow AndAlso row.Cells("RECORDID").Value.ToString = id Then
+                DataGridView1.CurrentCell = row.Cells(0)
+                DataGridView1_CellClick(DataGridView1, New DataGridViewCellEventArgs(0, row.Index))
+            End If
+        Next
+    End Sub
+
+    ''' <summary>searchwith, filled from the result lists, is shown to pick a result to search for in LASTRESULT.</summary>
+    Private Sub searchfor_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles searchfor.SelectedIndexChanged, searchfor.Click
+        searchwith.Visible = (Trim(searchfor.Text) = "LASTRESULT")
+    End Sub
+
+    Private Sub searchwith_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles searchwith.SelectedIndexChanged
+        TextBox1.Text = searchwith.Text
+    End Sub
+
+    ''' <summary>
+    ''' p1 to p4 are the masked phone boxes on screen; TextBox8 to TextBox11 (PHONE1, PHONE2, PHONE3,
+    ''' FAX), which the dial, save and search code read, follow them, and they show a loaded record's numbers.
+    ''' </summary>
+    Private Sub p1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles p1.TextChanged, p2.TextChanged, p3.TextChanged, p4.TextChanged
+        Dim boxes() As TextBox = {TextBox8, TextBox9, TextBox10, TextBox11}
+        Dim masked() As MaskedTextBox = {p1, p2, p3, p4}
+        Dim i As Integer = Array.IndexOf(masked, sender)
+        If masked(i).MaskCompleted Then
+            boxes(i).Text = masked(i).Text
+        ElseIf Not masked(i).Text.Any(AddressOf Char.IsDigit) Then
+            boxes(i).Text = ""
+        End If
+    End Sub
+
+    Private Sub TextBox8_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox8.TextChanged, TextBox9.TextChanged, TextBox10.TextChanged, TextBox11.TextChanged
+        Dim boxes() As TextBox = {TextBox8, TextBox9, TextBox10, TextBox11}
+        Dim masked() As MaskedTextBox = {p1, p2, p3, p4}
+        Dim i As Integer = Array.IndexOf(boxes, sender)
+        If masked(i).Text <> boxes(i).Text Then masked(i).Text = boxes(i).Text
+    End Sub
+
+    ''' <summary>
+    ''' The call back reminder, when csvcrm.ini's callbacktime is "15 Min": the call backs due in the
+    ''' next 15 minutes come up in the Call Back List; after one shows, apptimer waits 300 s before
+    ''' the next look.
+    ''' </summary>
+    Private Sub Timer15Min_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer15Min.Tick
+        If callbacktime <> "15 Min" Then Exit Sub
+        Dim first As String = Date.Now.ToString("MMddHHmm")
+        Dim last As String = Date.Now.AddMinutes(15).ToString("MMddHHmm")
+        Try
+            If CallBacksBetween(first, last).Rows.Count = 0 Then Exit Sub
+        Catch ex As Exception
+            Exit Sub
+        End Try
+        Timer15Min.Enabled = False
+        apptimer.Enabled = True
+        ListCallBacks(first, last, "")
+    End Sub
+
+    Private Sub apptimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles apptimer.Tick
+        apptimer.Enabled = False
+        Timer15Min.Enabled = True
+    End Sub
+
+    ''' <summary>Panel5 edits the Phone2 and Phone3 captions that Form3_Load reads from csvcrm.ini.</summary>
+    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
+        Dim file As String = "c:\powerdialer\bin\csvcrm.ini"
+        WriteINI("System", "phone2", Trim(TextBox27.Text), file)
+        WriteINI("System", "phone3", Trim(TextBox28.Text), file)
+        Label5.Text = If(Trim(TextBox27.Text) = "", "Phone2:", Trim(TextBox27.Text))
+        Label11.Text = If(Trim(TextBox28.Text) = "", "Phone3:", Trim(TextBox28.Text))
+        Panel5.Visible = False
+    End Sub
+
+End Class
