@@ -26,6 +26,10 @@ mkdir -p $pd/bin $pd/clicktocall $pd/datalists $pd/logs $pd/apps
 for f in searchlist lastresult lastresultbuttons; do
   [ -f $pd/bin/$f.txt ] || cp 001_CricketCRM/data/$f.txt $pd/bin/
 done
+# The stand-ins for the softphone and the helper programs (stubs/Apps).
+if [ ! -f $pd/apps/Softphone.exe ] || [ stubs/Apps/Program.vb -nt $pd/apps/Softphone.exe ]; then
+  bash stubs/Apps/lay.sh
+fi
 if ! ls $pd/datalists/*.mdb >/dev/null 2>&1; then
   sqlite3 $pd/datalists/contacts.mdb < 001_CricketCRM/data/contact1.sql
 fi

@@ -72,6 +72,11 @@ Module Here
     ''' <summary>The main window as the program starts it (its default instance), shown on a new list.</summary>
     Public Function StartMain(ParamArray contacts()() As String) As Form3
         NewList(contacts)
+        Return Start()
+    End Function
+
+    ''' <summary>The main window as the program starts it, shown on the active list.</summary>
+    Public Function Start() As Form3
         Dim main As Form3 = ProgramForms().Form3
         main.Show()
         Pump(800)
@@ -145,7 +150,7 @@ End Module
 Public MustInherit Class OnMainWindow
     Implements IDisposable
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
         Next

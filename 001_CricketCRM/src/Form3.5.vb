@@ -40,7 +40,7 @@ Partial Public Class Form3
         Return
     End Sub
 
-    Private Sub Call1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Call1.Click
+    Private Sub Call1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Call1.Click, Button25.Click
 
         ' A failed Kill, such as when no command file exists yet, must not stop the dial, so
         ' errors are skipped.
@@ -74,7 +74,7 @@ Partial Public Class Form3
         End If
     End Sub
 
-    Private Sub Hangup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Hangup.Click
+    Private Sub Hangup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Hangup.Click, hang1.Click, hang2.Click, hang3.Click, hang4.Click
         On Error Resume Next
         Kill("c:\powerdialer\clicktocall\callnumber.txt")
         Hangup.Visible = False
@@ -185,7 +185,7 @@ Partial Public Class Form3
         End If
     End Sub
 
-Private Sub ChooseAListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChooseAListToolStripMenuItem.Click
+Private Sub ChooseAListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChooseAListToolStripMenuItem.Click, ChooseaListPush.Click
         On Error Resume Next
         ListBox1.Items.Clear()
         Dim process2 As Process
@@ -254,7 +254,7 @@ Private Sub ChooseAListToolStripMenuItem_Click(ByVal sender As System.Object, By
     End Sub
 
 
-    Private Sub ListManagerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListManagerToolStripMenuItem.Click
+    Private Sub ListManagerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListManagerToolStripMenuItem.Click, BuildListPush.Click
         On Error Resume Next
         ListBox1.Items.Clear()
         Dim process2 As Process

@@ -163,6 +163,19 @@ Partial Public Class Form3
         Timer15Min.Enabled = True
     End Sub
 
+    Private Sub StartCricketToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartCricketToolStripMenuItem.Click
+        On Error Resume Next
+        ' The softphone lives beside the other helper programs.
+        Process.Start("c:\powerdialer\apps\Softphone.exe")
+    End Sub
+
+    ''' <summary>Brings this window, with the record in hand, in front of the softphone.</summary>
+    Private Sub poprecord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles poprecord.Click
+        Me.WindowState = FormWindowState.Normal
+        TabControl1.SelectTab(0)
+        Me.Activate()
+    End Sub
+
     ''' <summary>Panel5 edits the Phone2 and Phone3 captions that Form3_Load reads from csvcrm.ini.</summary>
     Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         Dim file As String = "c:\powerdialer\bin\csvcrm.ini"
