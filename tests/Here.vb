@@ -51,6 +51,14 @@ Module Here
         Return table
     End Function
 
+    ''' <summary>Runs SQL on the active list, as another program would.</summary>
+    Public Sub Sql(ByVal text As String)
+        Using cn As New SqliteConnection("Data Source=" & Root & "/powerdialer/datalists/contacts.mdb")
+            cn.Open()
+            Sql(cn, text)
+        End Using
+    End Sub
+
     Private Sub Sql(ByVal cn As SqliteConnection, ByVal text As String, ParamArray values() As String)
         Using cmd As New SqliteCommand(text, cn)
             For Each v As String In values

@@ -176,6 +176,16 @@ Partial Public Class Form3
         Me.Activate()
     End Sub
 
+    ''' <summary>
+    ''' Started by Settings (Form2) after a save: the main window takes the saved captions and options
+    ''' as at load, and the list shows the custom columns under them. Once per save.
+    ''' </summary>
+    Private Sub refreshscreen_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles refreshscreen.Tick
+        refreshscreen.Enabled = False
+        Form3_Load(sender, e)
+        Timer1_Tick(sender, e)
+    End Sub
+
     ''' <summary>Panel5 edits the Phone2 and Phone3 captions that Form3_Load reads from csvcrm.ini.</summary>
     Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         Dim file As String = "c:\powerdialer\bin\csvcrm.ini"
