@@ -14,6 +14,9 @@ if [ -n "$need" ]; then
   apt-get update && DEBIAN_FRONTEND=noninteractive apt-get install -y $need
 fi
 
+# The printer (stubs/printer.sh).
+bash stubs/printer.sh >/dev/null
+
 # Build if needed.
 out=001_CricketCRM/src/bin/Debug/net48
 if [ ! -f $out/CricketCRM.exe ] || [ -n "$(find 001_CricketCRM 002_My stubs -newer $out/CricketCRM.exe -type f -not -path '*/bin/*' -not -path '*/obj/*')" ]; then
@@ -27,7 +30,7 @@ for f in searchlist lastresult lastresultbuttons; do
   [ -f $pd/bin/$f.txt ] || cp 001_CricketCRM/data/$f.txt $pd/bin/
 done
 # The stand-ins for the softphone and the helper programs (stubs/Apps).
-if [ ! -f $pd/apps/Softphone.exe ] || [ stubs/Apps/Program.vb -nt $pd/apps/Softphone.exe ]; then
+if [ ! -f /usr/local/bin/notepad.exe ] || [ stubs/Apps/Program.vb -nt /usr/local/bin/notepad.exe ]; then
   bash stubs/Apps/lay.sh
 fi
 if ! ls $pd/datalists/*.mdb >/dev/null 2>&1; then

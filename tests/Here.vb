@@ -129,18 +129,25 @@ Module Here
     End Function
 
     ''' <summary>
-    ''' Runs an action while each message box it opens is answered with the button named, and returns
-    ''' the messages shown.
+    ''' Runs an action while each message box it opens is answered with the button named (one of a
+    ''' comma-separated list each, the last for the rest; an
+    ''' InputBox with the text typed), and returns the messages shown.
     ''' </summary>
-    Public Function Answering(ByVal answer As String, ByVal action As Action) As List(Of String)
+    Public Function Answering(ByVal answer As String, ByVal action As Action, Optional ByVal typed As String = Nothing) As List(Of String)
         Dim shown As New List(Of String)
+        Dim answers As New Queue(Of String)(answer.Split(","c))
         Dim watch As New Timer() With {.Interval = 50}
         AddHandler watch.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                        If f.GetType().Name = "MessageBoxForm" Then
                                            shown.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)))
+                                           If answers.Count > 1 Then answer = answers.Dequeue() Else answer = answers.Peek()
                                            Dim button = f.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = answer)
                                            button.PerformClick()
+                                       ElseIf typed IsNot Nothing AndAlso f.GetType() Is GetType(Form) Then
+                                           ' An InputBox: the text is typed and OK pressed.
+                                           f.Controls.OfType(Of TextBox)().First().Text = typed
+                                           f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
                                        End If
                                    Next
                                End Sub

@@ -186,6 +186,114 @@ Partial Public Class Form3
         Timer1_Tick(sender, e)
     End Sub
 
+    ''' <summary>
+    ''' Opens a web page or starts an e-mail (a mailto: address) in the program Windows hands such
+    ''' addresses to; missing is told when there is no address.
+    ''' </summary>
+    Private Sub OpenPage(ByVal address As String, ByVal missing As String)
+        If Trim(address) = "" Then
+            MsgBox(missing, MsgBoxStyle.OkOnly, "Nothing to open.")
+            Exit Sub
+        End If
+        Try
+            Process.Start("explorer.exe", Trim(address))
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
+        Dim address As String = Trim(Trim(TextBox13.Text) & " " & Trim(TextBox14.Text) & " " & Trim(TextBox15.Text) & " " & Trim(ZIP.Text))
+        If address = "" Then
+            OpenPage("", "There is no address to show.")
+        ElseIf ReadINI("System", "map", "c:\powerdialer\bin\csvcrm.ini") = "Zillow Maps" Then
+            OpenPage("https://www.zillow.com/homes/" & Uri.EscapeDataString(address) & "_rb/", "")
+        Else
+            OpenPage("https://www.google.com/maps/search/?api=1&query=" & Uri.EscapeDataString(address), "")
+        End If
+    End Sub
+
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
+        Dim site As String = Trim(TextBox7.Text)
+        If site <> "" AndAlso Not site.Contains("://") Then site = "http://" & site
+        OpenPage(site, "There is no website to open.")
+    End Sub
+
+    Private Sub EmailPush_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmailPush.Click
+        OpenPage(If(Trim(TextBox12.Text) = "", "", "mailto:" & Trim(TextBox12.Text)), "There is no e-mail address to write to.")
+    End Sub
+
+    ''' <summary>The help, dialer and update pages: their addresses are settings in csvcrm.ini [System].</summary>
+    Private Sub helpPush_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles helpPush.Click
+        OpenPage(ReadINI("System", "help", "c:\powerdialer\bin\csvcrm.ini"), "The help page is not set: put its address as help= under [System] in c:\powerdialer\bin\csvcrm.ini.")
+    End Sub
+
+    Private Sub getcricketPush_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles getcricketPush.Click
+        OpenPage(ReadINI("System", "getcricket", "c:\powerdialer\bin\csvcrm.ini"), "The dialer's page is not set: put its address as getcricket= under [System] in c:\powerdialer\bin\csvcrm.ini.")
+    End Sub
+
+    Private Sub updatelabel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles updatelabel.Click, UpdateYourSoftwareToolStripMenuItem.Click
+        OpenPage(ReadINI("System", "update", "c:\powerdialer\bin\csvcrm.ini"), "The update page is not set: put its address as update= under [System] in c:\powerdialer\bin\csvcrm.ini.")
+    End Sub
+
+    Private Sub Label17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label17.Click
+        TabControl1.SelectTab(1)
+    End Sub
+
+    ''' <summary>The custom results are edited in the text editor; the lists then show the edits.</summary>
+    Private Sub EditCustomLastResultsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditCustomLastResultsToolStripMenuItem.Click
+        Try
+            Process.Start("notepad.exe", "c:\powerdialer\bin\lastresult.txt").WaitForExit()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
+        LASTRESULTCB.Items.Clear()
+        searchwith.Items.Clear()
+        modLoadSave.LoadComboBox(LASTRESULTCB, "lastresult", (".txt"))
+        modLoadSave.LoadComboBox(searchwith, "lastresultbuttons", (".txt"))
+        modLoadSave.LoadComboBox(searchwith, "lastresult", (".txt"))
+    End Sub
+
+    Private Sub RenameOrDeleteAListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RenameOrDeleteAListToolStripMenuItem.Click
+        Dim OpenFileDialog1 As New OpenFileDialog
+        OpenFileDialog1.Title = "Rename or Delete a List"
+        OpenFileDialog1.InitialDirectory = "C:\Powerdialer\datalists"
+        OpenFileDialog1.Filter = "All files (*.mdb*)|*.mdb*"
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
+        Dim list As String = OpenFileDialog1.FileName
+        Select Case MsgBox("Do you want to RENAME " & IO.Path.GetFileName(list) & "? Yes renames it, No deletes it.", MsgBoxStyle.YesNoCancel, "Rename or Delete a List")
+            Case MsgBoxResult.Yes
+                Dim newName As String = Trim(InputBox("New name for the list:", "Rename a List", IO.Path.GetFileNameWithoutExtension(list)))
+                If newName = "" Then Exit Sub
+                If Not newName.ToLower.EndsWith(".mdb") Then newName = newName & ".mdb"
+                Rename(list, IO.Path.Combine(IO.Path.GetDirectoryName(list), newName))
+            Case MsgBoxResult.No
+                If MsgBox("Are you sure you want to DELETE " & IO.Path.GetFileName(list) & "?", MsgBoxStyle.YesNo, "Delete a List") = MsgBoxResult.Yes Then Kill(list)
+        End Select
+    End Sub
+
+    ''' <summary>Prints lines of text on the default printer.</summary>
+    Private Sub PrintLines(ByVal lines As IEnumerable(Of String))
+        Dim document As New Printing.PrintDocument()
+        AddHandler document.PrintPage, Sub(s As Object, page As Printing.PrintPageEventArgs) page.Graphics.DrawString(String.Join(vbCrLf, lines), New Font("Arial", 10), Brushes.Black, page.MarginBounds.Left, page.MarginBounds.Top)
+        Try
+            document.Print()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub PrintThisContactToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintThisContactToolStripMenuItem.Click
+        PrintLines({"Account: " & ACCNUM.Text, "Company: " & TextBox2.Text, "First Name: " & TextBox3.Text, "Last Name: " & TextBox4.Text, "Contact: " & TextBox5.Text, "Title: " & TextBox6.Text,
+                    "Phone1: " & TextBox8.Text, Label5.Text & " " & TextBox9.Text, Label11.Text & " " & TextBox10.Text, "Fax: " & TextBox11.Text, "Email: " & TextBox12.Text, "Website: " & TextBox7.Text,
+                    "Address: " & TextBox13.Text, "City: " & TextBox14.Text, "State: " & TextBox15.Text, "Zip: " & ZIP.Text, "LastResult: " & LASTRESULT.Text, "Notes: " & Notes.Text})
+    End Sub
+
+    Private Sub printapps_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles printapps.Click
+        PrintLines(New String() {AppLabel.Text}.Concat(ComboBox1.Items.Cast(Of String)()))
+    End Sub
+
     ''' <summary>Panel5 edits the Phone2 and Phone3 captions that Form3_Load reads from csvcrm.ini.</summary>
     Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
         Dim file As String = "c:\powerdialer\bin\csvcrm.ini"

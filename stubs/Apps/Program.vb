@@ -1,7 +1,8 @@
 ' Stand-in for the programs the main window starts, ends or hands work to, which can't be had here:
 ' the softphone (c:\powerdialer\apps\Softphone.exe), the list manager (listmanager.exe) and the report
-' builder (reportbuilder.exe) beside it. One program plays each, by the name of the file it runs as,
-' and records what it does in c:\powerdialer\logs\NAME.log.
+' builder (reportbuilder.exe) beside it, and Windows' own explorer.exe (which hands web pages and
+' mailto: addresses to the browser and the e-mail program) and notepad.exe. One program plays each,
+' by the name of the file it runs as, and records what it does in c:\powerdialer\logs\NAME.log.
 Module Program
 
     ''' <summary>c:\powerdialer: through the working folder's "c:" link when there is one, else /powerdialer.</summary>
@@ -16,9 +17,11 @@ Module Program
             Exit Sub
         End If
         Record("started " & String.Join(" ", args))
-        If Name <> "Softphone" Then
+        If Name = "listmanager" Or Name = "reportbuilder" Then
             Threading.Thread.Sleep(Threading.Timeout.Infinite)
         End If
+        ' explorer and notepad have recorded what they were asked to open: they are done.
+        If Name <> "Softphone" Then Exit Sub
         ' The softphone takes each command the main window writes to callnumber.txt: a number to
         ' dial, #HANGUP or #PAM1 to #PAM5.
         Dim commandFile As String = PowerDialer & "clicktocall/callnumber.txt"
