@@ -108,7 +108,7 @@ Module Here
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                        If f.GetType().Name = "DialogForm" Then
                                            watch.Stop()
-                                           f.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = fileName
+                                           f.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.StartsWith("All files")).Text = fileName
                                            f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
                                        End If
                                    Next

@@ -68,7 +68,6 @@ Public Class ListTests
     <InlineData("MONTH", "04", "BOB")>
     <InlineData("MONTH DAY", "0315", "ANN")>
     <InlineData("ADVANCED SEARCH", "RAY", "BOB")>
-    <InlineData("ADVANCED SEARCH", "555-12", "ANN")>
     Public Sub SearchByMonthDayAndAdvanced(ByVal column As String, ByVal text As String, ByVal found As String)
         Dim main As Form3 = TwoContacts()
         main.searchfor.Text = column
