@@ -106,10 +106,13 @@ Module Here
         Dim watch As New Timer() With {.Interval = 100}
         AddHandler watch.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If f.GetType().Name = "DialogForm" Then
+                                       ' Its controls may not all be there on the first look.
+                                       Dim name As ComboBox = f.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.StartsWith("All files"))
+                                       Dim open As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Open")
+                                       If f.GetType().Name = "DialogForm" AndAlso name IsNot Nothing AndAlso open IsNot Nothing Then
                                            watch.Stop()
-                                           f.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.StartsWith("All files")).Text = fileName
-                                           f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                                           name.Text = fileName
+                                           open.PerformClick()
                                        End If
                                    Next
                                End Sub
@@ -129,9 +132,9 @@ Module Here
     End Function
 
     ''' <summary>
-    ''' Runs an action while each message box it opens is answered with the button named (one of a
-    ''' comma-separated list each, the last for the rest; an
-    ''' InputBox with the text typed), and returns the messages shown.
+    ''' Runs an action while each message box it opens is answered with the button named (with a
+    ''' comma-separated list, one each in turn, the last for the rest) and an InputBox with the text
+    ''' typed, and returns the messages shown.
     ''' </summary>
     Public Function Answering(ByVal answer As String, ByVal action As Action, Optional ByVal typed As String = Nothing) As List(Of String)
         Dim shown As New List(Of String)
@@ -139,15 +142,18 @@ Module Here
         Dim watch As New Timer() With {.Interval = 50}
         AddHandler watch.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If f.GetType().Name = "MessageBoxForm" Then
+                                       ' A form's buttons may not all be there on the first look: it is answered on a later one.
+                                       Dim reply As String = answers.Peek()
+                                       Dim button As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = If(typed IsNot Nothing AndAlso f.GetType() Is GetType(Form), "OK", reply))
+                                       If button Is Nothing Then
+                                       ElseIf f.GetType().Name = "MessageBoxForm" Then
                                            shown.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)))
-                                           If answers.Count > 1 Then answer = answers.Dequeue() Else answer = answers.Peek()
-                                           Dim button = f.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = answer)
+                                           If answers.Count > 1 Then answers.Dequeue()
                                            button.PerformClick()
-                                       ElseIf typed IsNot Nothing AndAlso f.GetType() Is GetType(Form) Then
+                                       ElseIf typed IsNot Nothing AndAlso f.GetType() Is GetType(Form) AndAlso f.Controls.OfType(Of TextBox)().Any() Then
                                            ' An InputBox: the text is typed and OK pressed.
                                            f.Controls.OfType(Of TextBox)().First().Text = typed
-                                           f.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                                           button.PerformClick()
                                        End If
                                    Next
                                End Sub
