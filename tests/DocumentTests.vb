@@ -99,7 +99,7 @@ Public Class DocumentTests
     <Fact>
     Public Sub ARenamedListKeepsItsContacts()
         Dim main As Form3 = StartMain({"ANN", "LEE"})
-        Choosing("c:/powerdialer/datalists/contacts.mdb", Sub() Answering("Yes", Sub() main.RenameOrDeleteAListToolStripMenuItem.PerformClick(), "spring"))
+        Choosing(Root & "/powerdialer/datalists/contacts.mdb", Sub() Answering("Yes", Sub() main.RenameOrDeleteAListToolStripMenuItem.PerformClick(), "spring"))
         Assert.False(IO.File.Exists(Root & "/powerdialer/datalists/contacts.mdb"))
         Assert.True(IO.File.Exists(Root & "/powerdialer/datalists/spring.mdb"))
     End Sub
@@ -109,7 +109,7 @@ Public Class DocumentTests
     <InlineData("No", True)>
     Public Sub AListIsDeletedOnlyAfterYes(ByVal answer As String, ByVal kept As Boolean)
         Dim main As Form3 = StartMain({"ANN", "LEE"})
-        Choosing("c:/powerdialer/datalists/contacts.mdb", Sub() Answering("No," & answer, Sub() main.RenameOrDeleteAListToolStripMenuItem.PerformClick()))
+        Choosing(Root & "/powerdialer/datalists/contacts.mdb", Sub() Answering("No," & answer, Sub() main.RenameOrDeleteAListToolStripMenuItem.PerformClick()))
         Assert.Equal(kept, IO.File.Exists(Root & "/powerdialer/datalists/contacts.mdb"))
     End Sub
 

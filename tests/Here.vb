@@ -139,9 +139,11 @@ Module Here
     Public Function Answering(ByVal answer As String, ByVal action As Action, Optional ByVal typed As String = Nothing) As List(Of String)
         Dim shown As New List(Of String)
         Dim answers As New Queue(Of String)(answer.Split(","c))
+        Dim answered As New HashSet(Of Form)
         Dim watch As New Timer() With {.Interval = 50}
         AddHandler watch.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   ' A form answered is left to close: it is not answered again.
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(o) Not answered.Contains(o)).ToList()
                                        ' A form's buttons may not all be there on the first look: it is answered on a later one.
                                        Dim reply As String = answers.Peek()
                                        Dim button As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = If(typed IsNot Nothing AndAlso f.GetType() Is GetType(Form), "OK", reply))
@@ -149,10 +151,12 @@ Module Here
                                        ElseIf f.GetType().Name = "MessageBoxForm" Then
                                            shown.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f)))
                                            If answers.Count > 1 Then answers.Dequeue()
+                                           answered.Add(f)
                                            button.PerformClick()
                                        ElseIf typed IsNot Nothing AndAlso f.GetType() Is GetType(Form) AndAlso f.Controls.OfType(Of TextBox)().Any() Then
                                            ' An InputBox: the text is typed and OK pressed.
                                            f.Controls.OfType(Of TextBox)().First().Text = typed
+                                           answered.Add(f)
                                            button.PerformClick()
                                        End If
                                    Next

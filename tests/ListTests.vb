@@ -19,7 +19,7 @@ Public Class ListTests
         Pump()
         Assert.True(main.StartPanel.Visible)
 
-        Choosing("c:/powerdialer/datalists/other.mdb", Sub() main.ChooseAListToolStripMenuItem.PerformClick())
+        Choosing(Root & "/powerdialer/datalists/other.mdb", Sub() main.ChooseAListToolStripMenuItem.PerformClick())
         Pump()
         Assert.EndsWith("other.mdb", ReadINI("System", "activelist", Ini))
         Assert.False(main.StartPanel.Visible)

@@ -145,7 +145,7 @@ Public Class PhoneTests
         IO.File.WriteAllText(Root & "/powerdialer/bin/csvcrm.ini", "[System]" & vbLf)
         Dim main As Form3 = Start()
         Assert.True(main.StartPanel.Visible)
-        Choosing("c:/powerdialer/datalists/contacts.mdb", Sub() main.ChooseaListPush.PerformClick())
+        Choosing(Root & "/powerdialer/datalists/contacts.mdb", Sub() main.ChooseaListPush.PerformClick())
         Pump()
         Assert.Equal({"ANN"}, Shown(main, "FIRSTNAME"))
     End Sub
