@@ -3,7 +3,6 @@
 # C:\powerdialer as /powerdialer and runs the program from a folder whose "c:" links to "/".
 set -e
 cd "$(dirname "$0")"
-root=$PWD
 
 # What a new machine lacks.
 need=""
