@@ -103,13 +103,16 @@ Public Class HandlerTests
 
     <Fact>
     Public Sub AResultPickedInSearchWithBecomesTheSearchText()
-        Dim main As Form3 = StartMain({"ANN", "LEE", "555-123-4567", "HOT"})
+        Dim main As Form3 = StartMain({"ANN", "LEE", "555-123-4567", "HOT"}, {"BOB", "RAY", "555-222-3333", "SOLD"})
         main.searchfor.SelectedItem = "FIRSTNAME"
         Assert.False(main.searchwith.Visible)
         main.searchfor.SelectedItem = "LASTRESULT"
         Assert.True(main.searchwith.Visible)
-        main.searchwith.SelectedItem = "WARM"
-        Assert.Equal("WARM", main.TextBox1.Text)
+        Assert.True(main.Panel4.ClientRectangle.Contains(main.searchwith.Bounds))
+        main.searchwith.SelectedItem = "HOT"
+        Assert.Equal("HOT", main.TextBox1.Text)
+        main.Button1.PerformClick()
+        Assert.Equal({"ANN"}, Shown(main, "FIRSTNAME"))
     End Sub
 
     <Fact>

@@ -111,6 +111,8 @@ Partial Public Class Form3
     ''' <summary>searchwith, filled from the result lists, is shown to pick a result to search for in LASTRESULT.</summary>
     Private Sub searchfor_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles searchfor.SelectedIndexChanged, searchfor.Click
         searchwith.Visible = (Trim(searchfor.Text) = "LASTRESULT")
+        ' searchwith lies just below Panel4 (its Top is the panel's height): the panel grows to show it.
+        Panel4.Height = If(searchwith.Visible, searchwith.Bottom + 4, searchwith.Top)
     End Sub
 
     Private Sub searchwith_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles searchwith.SelectedIndexChanged
