@@ -9,9 +9,13 @@ need=""
 command -v mono >/dev/null || need="$need mono-complete"
 command -v sqlite3 >/dev/null || need="$need sqlite3"
 if [ -z "$DISPLAY" ] && ! command -v xvfb-run >/dev/null; then need="$need xvfb xauth"; fi
+[ -d /usr/share/fonts/truetype/liberation ] || need="$need fonts-liberation"
 if [ -n "$need" ]; then
   apt-get update && DEBIAN_FRONTEND=noninteractive apt-get install -y $need
 fi
+
+# The fonts (stubs/fonts.conf): Liberation Sans for "Microsoft Sans Serif".
+cmp -s stubs/fonts.conf /etc/fonts/local.conf || cp stubs/fonts.conf /etc/fonts/local.conf
 
 # The printer (stubs/printer.sh).
 bash stubs/printer.sh >/dev/null
