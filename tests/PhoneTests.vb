@@ -26,9 +26,10 @@ Public Class PhoneTests
         Return Process.GetProcessesByName(name).Length > 0
     End Function
 
+    ''' <summary>Starts a helper, and waits until the main window's once-a-second look (Apprunning) has seen it.</summary>
     Private Function Helper(ByVal name As String) As Process
         Dim p As Process = Process.Start(Apps & name & ".exe")
-        Pump(800)
+        Pump(1500)
         Return p
     End Function
 

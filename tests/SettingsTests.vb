@@ -68,7 +68,7 @@ Public Class SettingsTests
         Pump()
         Dim phone As Process = Process.Start("/powerdialer/apps/Softphone.exe")
         Try
-            Pump(1200)
+            Pump(1500)
             ClickRow(main, 0)
             main.PAM2.PerformClick()
         Finally
