@@ -8,6 +8,7 @@ Module Here
     Public ReadOnly Root As String = MakeRoot()
     Public Const Ini As String = "c:\powerdialer\bin\csvcrm.ini"
     Public Const List As String = "c:\powerdialer\datalists\contacts.mdb"
+    Public Const Apps As String = "/powerdialer/apps/"
 
     Private Function MakeRoot() As String
         Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "crm-" & Guid.NewGuid().ToString("N"))
@@ -76,6 +77,13 @@ Module Here
             Threading.Thread.Sleep(10)
         End While
     End Sub
+
+    ''' <summary>Starts a helper, and waits until the main window's once-a-second look (Apprunning) has seen it.</summary>
+    Public Function Helper(ByVal name As String) As Process
+        Dim p As Process = Process.Start(Apps & name & ".exe")
+        Pump(1500)
+        Return p
+    End Function
 
     ''' <summary>The main window as the program starts it (its default instance), shown on a new list.</summary>
     Public Function StartMain(ParamArray contacts()() As String) As Form3

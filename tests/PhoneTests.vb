@@ -2,8 +2,6 @@
 Public Class PhoneTests
     Inherits OnMainWindow
 
-    Private Const Apps As String = "/powerdialer/apps/"
-
     Public Overrides Sub Dispose()
         MyBase.Dispose()
         For Each name As String In {"Softphone", "listmanager", "reportbuilder"}
@@ -24,13 +22,6 @@ Public Class PhoneTests
 
     Private Function Running(ByVal name As String) As Boolean
         Return Process.GetProcessesByName(name).Length > 0
-    End Function
-
-    ''' <summary>Starts a helper, and waits until the main window's once-a-second look (Apprunning) has seen it.</summary>
-    Private Function Helper(ByVal name As String) As Process
-        Dim p As Process = Process.Start(Apps & name & ".exe")
-        Pump(1500)
-        Return p
     End Function
 
     <Fact>

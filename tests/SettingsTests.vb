@@ -66,9 +66,8 @@ Public Class SettingsTests
         Assert.Equal("True", ReadINI("System", "savepam", Ini))
         settings.Button3.PerformClick()
         Pump()
-        Dim phone As Process = Process.Start("/powerdialer/apps/Softphone.exe")
+        Dim phone As Process = Helper("Softphone")
         Try
-            Pump(1500)
             ClickRow(main, 0)
             main.PAM2.PerformClick()
         Finally
