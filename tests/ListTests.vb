@@ -9,6 +9,14 @@ Public Class ListTests
                          {"BOB", "RAY", "555-222-3333", "SOLD", "", "041524", "04SOLD", "0415SOLD"})
     End Function
 
+    ''' <summary>Presses and lets go the mouse on a cell of the grid, as the agent does.</summary>
+    Private Sub MouseOn(ByVal main As Form3, ByVal row As Integer)
+        Dim cell = main.DataGridView1.GetCellDisplayRectangle(3, row, False)
+        For Each name As String In {"OnMouseDown", "OnMouseUp"}
+            GetType(DataGridView).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(main.DataGridView1, {New MouseEventArgs(MouseButtons.Left, 1, cell.X + 4, cell.Y + 4, 0)})
+        Next
+    End Sub
+
     <Fact>
     Public Sub ChooseAListFillsTheGridWithItsCustomColumns()
         NewList({"ANN", "LEE"}, {"BOB", "RAY"})
@@ -49,6 +57,13 @@ Public Class ListTests
         main.Button5.PerformClick()
         Assert.Equal("BOB", main.TextBox3.Text)
         Assert.Equal("Record: 2 of 2", main.recCount1.Text)
+
+        ' The blank new-record row below the last record holds none: the form stays as it was.
+        MouseOn(main, 0)
+        Assert.Equal("ANN", main.TextBox3.Text)
+        MouseOn(main, 2)
+        Assert.Equal("ANN", main.TextBox3.Text)
+        Assert.Equal("Record: 1 of 2", main.recCount1.Text)
     End Sub
 
     <Fact>
@@ -129,6 +144,29 @@ Public Class ListTests
         Assert.False(main.Panel1.Visible)
     End Sub
 
+    <Fact>
+    Public Sub ACallBackThatCannotBeSavedIsToldAndKeepsTheResult()
+        Dim main As Form3 = TwoContacts()
+        ClickRow(main, 0)
+        main.Button14.PerformClick()
+        main.Button6.PerformClick()
+        main.DateTimePicker1.Value = New Date(2026, 7, 4)
+        Sql("Alter table contact1 rename to away")
+        Dim shown = Answering("OK", Sub() main.Button8.PerformClick())
+        Assert.Single(shown)
+        Assert.Contains("contact1", shown(0), StringComparison.OrdinalIgnoreCase)
+        Assert.Equal("NO ANSWER", main.LASTRESULT.Text)
+
+        ' Once the list is back, the call back is set again and saved as it should be.
+        Sql("Alter table away rename to contact1")
+        main.Button6.PerformClick()
+        main.DateTimePicker1.Value = New Date(2026, 7, 5)
+        Answering("OK", Sub() main.Button8.PerformClick())
+        Dim row As DataRow = Rows("Select * from contact1 where FIRSTNAME = 'ANN'").Rows(0)
+        Assert.Equal("NO ANSWER", row("LASTRESULT"))
+        Assert.Equal("07050900", row("MERGECODES"))
+    End Sub
+
     <Theory>
     <InlineData("", "You must choose a LASTRESULT to save this record.", "OK")>
     <InlineData("NOT CALLED", "Do you want to keep LASTRESULT the way it is?.", "No")>
@@ -174,6 +212,19 @@ Public Class ListTests
         main.Button20.PerformClick()
         Assert.Equal({"ANN"}, Shown(main, "FIRSTNAME"))
         Assert.Equal({"07/01/2026 03:00 PM  ANN LEE (555-123-4567) 1"}, main.ComboBox1.Items.Cast(Of String)())
+    End Sub
+
+    <Theory>
+    <InlineData("Button9")>
+    <InlineData("Button20")>
+    <InlineData("Button21")>
+    Public Sub CallBackListsOfAListThatCannotBeReadTellAndStop(ByVal name As String)
+        Dim main As Form3 = TwoContacts()
+        CType(Find(main, "Button19"), Button).PerformClick()
+        Sql("Alter table contact1 rename to away")
+        Dim shown = Answering("OK", Sub() CType(Find(main, name), Button).PerformClick())
+        Assert.Single(shown)
+        Assert.False(main.CBPanel.Visible)
     End Sub
 
     <Theory>

@@ -9,8 +9,8 @@ Public Class Form1
             MsgBox("Type the new contact's details before saving.", MsgBoxStyle.Information, "Nothing to save")
             Exit Sub
         End If
+        Dim oleConnection As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & ReadINI("System", "activelist", "c:\powerdialer\bin\csvcrm.ini"))
         Try
-            Dim oleConnection As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & ReadINI("System", "activelist", "c:\powerdialer\bin\csvcrm.ini"))
             Dim sqlcommand As New OleDb.OleDbCommand("Insert into contact1 (COMPANY,FIRSTNAME,LASTNAME,CONTACT,TITLE,WEBSITE,PHONE1,PHONE2,PHONE3,FAX,EMAIL,ADDRESS1,CITY,STATE,ZIP,NOTES) values (?,?,?,?,?,?,?,?,?,?,?,?,?,?,?,?)", oleConnection)
             For Each fieldValue As String In values
                 sqlcommand.Parameters.AddWithValue("?", fieldValue)
@@ -19,6 +19,7 @@ Public Class Form1
             sqlcommand.ExecuteNonQuery()
             oleConnection.Close()
         Catch ex As Exception
+            oleConnection.Close()
             MsgBox(ex.Message)
             Exit Sub
         End Try

@@ -12,7 +12,7 @@ Public Class Form2
         TextBox25.Text = TextBox25.Text.ToUpper
         TextBox26.Text = TextBox26.Text.ToUpper
         ' From here any failing INI call or Form3 access is skipped and the next line runs, so a
-        ' save can be partial.
+        ' save can be partial; a failed write is shown once all have been tried.
         On Error Resume Next
         Dim crmfile As String
         crmfile = "c:\powerdialer\bin\csvcrm.ini"
@@ -29,6 +29,7 @@ Public Class Form2
         WriteINI("System", "showcustom", customCheck.Checked, crmfile)
         WriteINI("System", "map", Trim(MapSearch.Text), crmfile)
         WriteINI("System", "savepam", savepam.Checked, crmfile)
+        If Err.Number <> 0 Then MsgBox(Err.Description)
         ' Labels are reread from the file, not copied from the boxes, so they show what was
         ' actually stored.
         user1.Text = ReadINI("System", "user1", crmfile)

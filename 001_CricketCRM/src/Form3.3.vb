@@ -11,8 +11,8 @@ Partial Public Class Form3
         ' lists only needs the setting changed and this method called again.
         strFileName = ReadINI("System", "activelist", x)
         dataBase = strFileName
+        Dim cn As New OleDb.OleDbConnection
         Try
-            Dim cn As New OleDb.OleDbConnection
             Dim ds As New DataSet
             Dim tables As New DataTable
             Dim sql As String
@@ -37,6 +37,7 @@ Partial Public Class Form3
         Catch ex As Exception
             ' If the file cannot be opened or read, the start panel is shown and the column and
             ' label setup below is skipped.
+            cn.Close()
             StartPanel.Visible = True
             Exit Sub
 
@@ -497,6 +498,8 @@ Partial Public Class Form3
     ''' </summary>
     Private Sub DataGridView1_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         counter = DataGridView1.CurrentRow.Index
+        ' The grid's blank new-record row holds no record: the form stays on the record shown.
+        If DataGridView1.CurrentRow.IsNewRow Then Exit Sub
         Dim i As Integer
         With DataGridView1
             ' A negative row index means a header was clicked, so no record fields are loaded.

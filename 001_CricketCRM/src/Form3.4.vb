@@ -12,8 +12,8 @@ Partial Public Class Form3
         Dim ff As String = Trim(searchfor.Text)
 
 
+        Dim oleConnection As New OleDbConnection()
         Try
-            Dim oleConnection As New OleDbConnection()
             Dim oleDataSet As New DataSet()
             Dim oleDataTable As New DataTable()
             Dim oleDataAdapter As New OleDbDataAdapter()
@@ -58,6 +58,7 @@ Partial Public Class Form3
             DataGridView1.DataSource = oleDataTable
             oleConnection.Close()
         Catch ex As Exception
+            oleConnection.Close()
             MsgBox(ex.Message)
         End Try
         ' Counts one fewer than the grid's rows. Button9 relies on this text reading "0" when
@@ -242,9 +243,9 @@ Partial Public Class Form3
 
 
             'Call save data
+            Dim oleConnection As New OleDbConnection
             Try
 
-                Dim oleConnection As New OleDbConnection
                 Dim strSQL As String
                 strSQL = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + dataBase
                 Dim sqlcommand5 As New OleDbCommand()
@@ -276,9 +277,13 @@ Partial Public Class Form3
                 End If
 
             Catch ex As Exception
+                ' The chosen result and callback stay: the agent sets the call back again and saves.
+                oleConnection.Close()
+                MsgBox(ex.Message)
+                Panel1.Visible = False
+                Exit Sub
             End Try
-            ' Runs whether or not the update succeeded, so the chosen result and callback are
-            ' cleared either way.
+            ' Runs once the update has succeeded.
             LASTRESULT.Text = ""
             CALLBACK.Text = ""
             Panel1.Visible = False
@@ -310,8 +315,8 @@ Partial Public Class Form3
         DateTimePicker1.Value = Now
         Dim zz As String = (DateTimePicker1.Value.ToString("MMdd"))
 
+        Dim oleConnection As New OleDbConnection()
         Try
-            Dim oleConnection As New OleDbConnection()
             Dim oleDataSet As New DataSet()
             Dim oleDataTable As New DataTable()
             Dim oleDataAdapter As New OleDbDataAdapter()
@@ -329,6 +334,10 @@ Partial Public Class Form3
             DataGridView1.DataSource = oleDataTable
             oleConnection.Close()
         Catch ex As Exception
+            ' The count below would come from the grid as it was, so nothing more is done.
+            oleConnection.Close()
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
         recCount.Text = DataGridView1.RowCount - 1
         recCount1.Text = "Record: 1 of " & recCount.Text

@@ -5,8 +5,8 @@ Partial Public Class Form3
 
 
     Private Sub DeleteRecordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteRecordToolStripMenuItem.Click
+        Dim con As New OleDbConnection()
         Try
-            Dim con As New OleDbConnection()
             Dim cmd As New OleDbCommand()
             Dim mydelete As MsgBoxResult
             mydelete = _
@@ -27,8 +27,7 @@ Partial Public Class Form3
             cmd.Connection = con
             con.Open()
             ' myid is placed without quotes, so it must hold a numeric RECORDID. If it is empty
-            ' the statement fails, and the empty Catch means nothing is deleted and no message is
-            ' shown.
+            ' the statement fails, nothing is deleted and the Catch shows the error.
             cmd.CommandText = "Delete * from contact1 where RECORDID=" & myid & ""
             cmd.ExecuteNonQuery()
             cmd.Dispose()
@@ -36,6 +35,8 @@ Partial Public Class Form3
             load_data()
             con.Close()
         Catch ex As Exception
+            con.Close()
+            MsgBox(ex.Message)
         End Try
         Return
     End Sub
@@ -173,12 +174,10 @@ Partial Public Class Form3
                 ("c:\powerdialer\clicktocall\callnumber.txt", True)
             sw.WriteLine(TextBox11.Text)
             sw.Close()
-            ' Unlike the other three dial buttons, this one leaves all four dial buttons enabled
-            ' after writing the number.
-            Call1.Enabled = True
-            Call2.Enabled = True
-            Call3.Enabled = True
-            Call4.Enabled = True
+            Call1.Enabled = False
+            Call2.Enabled = False
+            Call3.Enabled = False
+            Call4.Enabled = False
             LastDatetxt.Text = DateTime.Now.ToString("MM/dd/yyyy")
             LastTimetxt.Text = DateTime.Now.ToString("hh:mm tt")
             hang4.Visible = True
@@ -485,8 +484,8 @@ Private Sub ChooseAListToolStripMenuItem_Click(ByVal sender As System.Object, By
         ' "MMdd" gives the month and day as four digits, e.g. "0305" for the fifth of March, and
         ' LIKE '0305%' matches every MERGECODES value that begins with them. The year is ignored.
         Dim auto10del As String = DateTimePicker1.Value.ToString("MMdd")
+        Dim ObjCon As New OleDbConnection
         Try
-            Dim ObjCon As New OleDbConnection
             Dim ds As New DataSet
             Dim dt As New DataTable
             Dim da As New OleDbDataAdapter
@@ -500,7 +499,10 @@ Private Sub ChooseAListToolStripMenuItem_Click(ByVal sender As System.Object, By
             DataGridView1.DataSource = dt
             ObjCon.Close()
         Catch ex As Exception
+            ' The count below would come from the grid as it was, so nothing more is done.
+            ObjCon.Close()
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         ' One is taken off for the grid's trailing new-record row. For example, three matches show
         ' a RowCount of 4, which gives 3.

@@ -8,8 +8,8 @@ Partial Public Class Form3
             MsgBox("You must choose a LASTRESULT to save this record.", MsgBoxStyle.Information, "Choose a LASTRESULT option")
             Exit Sub
         End If
+        Dim oleConnection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + dataBase)
         Try
-            Dim oleConnection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + dataBase)
             ' The fields Button8 writes, but MERGECODES: the record keeps its call back as it is.
             Dim sqlcommand2 As New OleDbCommand("Update Contact1 set COMPANY=?, FIRSTNAME=?,LASTNAME=?,CONTACT=?,TITLE=?,WEBSITE=?,PHONE1=?,PHONE2=?,PHONE3=?,FAX=?,EMAIL=?,ADDRESS1=?,CITY=?,STATE=?,ZIP=?,ACCOUNTNO=?,LASTRESULT=?,NOTES=?,USER1=?,USER2=?,USER3=?,USER4=?,USER5=?,USER6=?,AGENT=?,USER7=?,USER8=?,USER9=?,USER10=?,CREATEAT=?,LASTDATE=?,LASTTIME=?,STATUS='A',CREATEBY=?,CREATEON=? where RECORDID=?", oleConnection)
             For Each fieldValue As String In New String() {TextBox2.Text, TextBox3.Text, TextBox4.Text, TextBox5.Text, TextBox6.Text, TextBox7.Text, TextBox8.Text, TextBox9.Text, TextBox10.Text, TextBox11.Text, TextBox12.Text, TextBox13.Text, TextBox14.Text, TextBox15.Text, ZIP.Text, ACCNUM.Text, LASTRESULT.Text, Notes.Text, TextBox17.Text, TextBox18.Text, TextBox19.Text, TextBox20.Text, TextBox21.Text, TextBox22.Text, AgentTxT.Text, TextBox23.Text, TextBox24.Text, TextBox25.Text, TextBox26.Text, CALLBACK.Text, LastDatetxt.Text, LastTimetxt.Text, createby.Text, createon.Text}
@@ -20,6 +20,7 @@ Partial Public Class Form3
             sqlcommand2.ExecuteNonQuery()
             oleConnection.Close()
         Catch ex As Exception
+            oleConnection.Close()
             MsgBox(ex.Message)
             Exit Sub
         End Try
@@ -38,6 +39,7 @@ Partial Public Class Form3
             DataGridView1.DataSource = CallBacksBetween(first, last)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         End Try
         recCount.Text = DataGridView1.RowCount - 1
         recCount1.Text = "Record: 1 of " & recCount.Text
@@ -71,8 +73,11 @@ Partial Public Class Form3
         oleDataAdapter.SelectCommand.Parameters.AddWithValue("?", last)
         Dim oleDataTable As New DataTable()
         oleConnection.Open()
-        oleDataAdapter.Fill(oleDataTable)
-        oleConnection.Close()
+        Try
+            oleDataAdapter.Fill(oleDataTable)
+        Finally
+            oleConnection.Close()
+        End Try
         Return oleDataTable
     End Function
 
