@@ -21,23 +21,23 @@ cmp -s stubs/fonts.conf /etc/fonts/local.conf || cp stubs/fonts.conf /etc/fonts/
 bash stubs/printer.sh >/dev/null
 
 # Build if needed.
-out=001_CricketCRM/src/bin/Debug/net48
-if [ ! -f $out/CricketCRM.exe ] || [ -n "$(find 001_CricketCRM 002_My stubs -newer $out/CricketCRM.exe -type f -not -path '*/bin/*' -not -path '*/obj/*')" ]; then
-  dotnet build 001_CricketCRM/src/CricketCRM.vbproj
+out=CricketCRM/src/bin/Debug/net48
+if [ ! -f $out/CricketCRM.exe ] || [ -n "$(find CricketCRM My stubs -newer $out/CricketCRM.exe -type f -not -path '*/bin/*' -not -path '*/obj/*')" ]; then
+  dotnet build CricketCRM/src/CricketCRM.vbproj
 fi
 
 # C:\powerdialer, with the list files and an empty list made from the schema.
 pd=/powerdialer
 mkdir -p $pd/bin $pd/clicktocall $pd/datalists $pd/logs $pd/apps
 for f in searchlist lastresult lastresultbuttons; do
-  [ -f $pd/bin/$f.txt ] || cp 001_CricketCRM/data/$f.txt $pd/bin/
+  [ -f $pd/bin/$f.txt ] || cp CricketCRM/data/$f.txt $pd/bin/
 done
 # The stand-ins for the softphone and the helper programs (stubs/Apps).
 if [ ! -f /usr/local/bin/notepad.exe ] || [ stubs/Apps/Program.vb -nt /usr/local/bin/notepad.exe ]; then
   bash stubs/Apps/lay.sh
 fi
 if ! ls $pd/datalists/*.mdb >/dev/null 2>&1; then
-  sqlite3 $pd/datalists/contacts.mdb < 001_CricketCRM/data/contact1.sql
+  sqlite3 $pd/datalists/contacts.mdb < CricketCRM/data/contact1.sql
 fi
 
 cd $out

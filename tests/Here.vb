@@ -12,7 +12,7 @@ Module Here
 
     Private Function MakeRoot() As String
         Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "crm-" & Guid.NewGuid().ToString("N"))
-        Dim data As String = IO.Path.GetFullPath(IO.Path.Combine(AppContext.BaseDirectory, "../../../../001_CricketCRM/data"))
+        Dim data As String = IO.Path.GetFullPath(IO.Path.Combine(AppContext.BaseDirectory, "../../../../CricketCRM/data"))
         For Each folder As String In {"bin", "clicktocall", "datalists", "logs", "apps"}
             IO.Directory.CreateDirectory(dir & "/powerdialer/" & folder)
         Next
