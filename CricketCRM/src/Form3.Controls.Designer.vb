@@ -1,6 +1,4 @@
 Partial Class Form3
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents Button20 As System.Windows.Forms.Button
     Friend WithEvents Panel3 As System.Windows.Forms.Panel

@@ -1,9 +1,5 @@
-Imports System.Data.OleDb
-Imports System.Text
 Partial Public Class Form3
 #Region "VariablesANDDesigne"
-    Inherits System.Windows.Forms.Form
-
     Private WithEvents datalistnow As System.Windows.Forms.Label
     ''' <summary>
     ''' Apprunning, softphonewatch and timedate all start enabled at 1000 ms, so each ticks once a

@@ -1,8 +1,6 @@
 Imports System.Data.OleDb
 
 Partial Public Class Form3
-    Inherits System.Windows.Forms.Form
-
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If LASTRESULT.Text = "" Then
             MsgBox("You must choose a LASTRESULT to save this record.", MsgBoxStyle.Information, "Choose a LASTRESULT option")

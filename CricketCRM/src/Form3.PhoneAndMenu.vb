@@ -1,8 +1,6 @@
 Imports System.Data.OleDb
 
 Partial Public Class Form3
-    Inherits System.Windows.Forms.Form
-
 
     Private Sub DeleteRecordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteRecordToolStripMenuItem.Click
         Dim con As New OleDbConnection()

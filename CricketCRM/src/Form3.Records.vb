@@ -1,9 +1,4 @@
-Imports System.Runtime.InteropServices
-
-
 Partial Public Class Form3
-    Inherits System.Windows.Forms.Form
-
     Sub load_data()
         Dim x As String
         x = "c:\powerdialer\bin\csvcrm.ini"

@@ -1,8 +1,6 @@
 Imports System.Data.OleDb
 
 Partial Public Class Form3
-    Inherits System.Windows.Forms.Form
-
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim file As String = "c:\powerdialer\bin\csvcrm.ini"
         WriteINI("System", "searchfor", Trim(searchfor.Text), file)

@@ -1,6 +1,4 @@
 Partial Class Form3
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents searchfor As System.Windows.Forms.ComboBox
     Friend WithEvents createby As System.Windows.Forms.TextBox
     Friend WithEvents createon As System.Windows.Forms.TextBox
