@@ -188,7 +188,7 @@ Public Class Form2
 
     End Sub
 
-    Private Sub searchfor_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MapSearch.SelectedIndexChanged
+    Private Sub MapSearch_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MapSearch.SelectedIndexChanged
 
     End Sub
 

@@ -9,13 +9,13 @@ Partial Public Class Form3
         Dim oleConnection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + dataBase)
         Try
             ' The fields Button8 writes, but MERGECODES: the record keeps its call back as it is.
-            Dim sqlcommand2 As New OleDbCommand("Update Contact1 set COMPANY=?, FIRSTNAME=?,LASTNAME=?,CONTACT=?,TITLE=?,WEBSITE=?,PHONE1=?,PHONE2=?,PHONE3=?,FAX=?,EMAIL=?,ADDRESS1=?,CITY=?,STATE=?,ZIP=?,ACCOUNTNO=?,LASTRESULT=?,NOTES=?,USER1=?,USER2=?,USER3=?,USER4=?,USER5=?,USER6=?,AGENT=?,USER7=?,USER8=?,USER9=?,USER10=?,CREATEAT=?,LASTDATE=?,LASTTIME=?,STATUS='A',CREATEBY=?,CREATEON=? where RECORDID=?", oleConnection)
+            Dim sqlcommand As New OleDbCommand("Update Contact1 set COMPANY=?, FIRSTNAME=?,LASTNAME=?,CONTACT=?,TITLE=?,WEBSITE=?,PHONE1=?,PHONE2=?,PHONE3=?,FAX=?,EMAIL=?,ADDRESS1=?,CITY=?,STATE=?,ZIP=?,ACCOUNTNO=?,LASTRESULT=?,NOTES=?,USER1=?,USER2=?,USER3=?,USER4=?,USER5=?,USER6=?,AGENT=?,USER7=?,USER8=?,USER9=?,USER10=?,CREATEAT=?,LASTDATE=?,LASTTIME=?,STATUS='A',CREATEBY=?,CREATEON=? where RECORDID=?", oleConnection)
             For Each fieldValue As String In New String() {TextBox2.Text, TextBox3.Text, TextBox4.Text, TextBox5.Text, TextBox6.Text, TextBox7.Text, TextBox8.Text, TextBox9.Text, TextBox10.Text, TextBox11.Text, TextBox12.Text, TextBox13.Text, TextBox14.Text, TextBox15.Text, ZIP.Text, ACCNUM.Text, LASTRESULT.Text, Notes.Text, TextBox17.Text, TextBox18.Text, TextBox19.Text, TextBox20.Text, TextBox21.Text, TextBox22.Text, AgentTxT.Text, TextBox23.Text, TextBox24.Text, TextBox25.Text, TextBox26.Text, CALLBACK.Text, LastDatetxt.Text, LastTimetxt.Text, createby.Text, createon.Text}
-                sqlcommand2.Parameters.AddWithValue("?", fieldValue)
+                sqlcommand.Parameters.AddWithValue("?", fieldValue)
             Next
-            sqlcommand2.Parameters.AddWithValue("?", CInt(myid))
+            sqlcommand.Parameters.AddWithValue("?", CInt(myid))
             oleConnection.Open()
-            sqlcommand2.ExecuteNonQuery()
+            sqlcommand.ExecuteNonQuery()
             oleConnection.Close()
         Catch ex As Exception
             oleConnection.Close()

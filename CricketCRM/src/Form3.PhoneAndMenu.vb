@@ -19,9 +19,7 @@ Partial Public Class Form3
                 Case MsgBoxResult.Cancel
                     Exit Sub
             End Select
-            Dim s As String
-            s = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & dataBase
-            con.ConnectionString = s
+            con.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & dataBase
             cmd.Connection = con
             con.Open()
             ' myid is placed without quotes, so it must hold a numeric RECORDID. If it is empty
@@ -36,7 +34,6 @@ Partial Public Class Form3
             con.Close()
             MsgBox(ex.Message)
         End Try
-        Return
     End Sub
 
     Private Sub Call1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Call1.Click, Button25.Click
@@ -186,7 +183,7 @@ Private Sub ChooseAListToolStripMenuItem_Click(ByVal sender As System.Object, By
         On Error Resume Next
         ListBox1.Items.Clear()
         Dim process2 As Process
-        Dim objProcss As Process
+        Dim objProcess As Process
         Dim ini As String
         For Each process2 In Process.GetProcesses()
             ListBox1.Items.Add(process2.ProcessName.ToString())
@@ -198,12 +195,12 @@ Private Sub ChooseAListToolStripMenuItem_Click(ByVal sender As System.Object, By
             End If
         Next process2
         ListBox1.Items.Clear()
-        For Each objProcss In Process.GetProcesses()
-            ListBox1.Items.Add(objProcss.ProcessName.ToString())
-            If String.Compare(objProcss.ProcessName, "listmanager", True) = 0 Then
-                objProcss.Kill()
+        For Each objProcess In Process.GetProcesses()
+            ListBox1.Items.Add(objProcess.ProcessName.ToString())
+            If String.Compare(objProcess.ProcessName, "listmanager", True) = 0 Then
+                objProcess.Kill()
             End If
-        Next objProcss
+        Next objProcess
         Dim OpenFileDialog1 As New OpenFileDialog
 
         With OpenFileDialog1
@@ -232,7 +229,7 @@ Private Sub ChooseAListToolStripMenuItem_Click(ByVal sender As System.Object, By
         On Error Resume Next
         ListBox1.Items.Clear()
         Dim process2 As Process
-        Dim objProcss As Process
+        Dim objProcess As Process
         For Each process2 In Process.GetProcesses()
             ListBox1.Items.Add(process2.ProcessName.ToString())
             If String.Compare(process2.ProcessName, "reportbuilder", True) = 0 Then
@@ -240,12 +237,12 @@ Private Sub ChooseAListToolStripMenuItem_Click(ByVal sender As System.Object, By
             End If
         Next process2
         ListBox1.Items.Clear()
-        For Each objProcss In Process.GetProcesses()
-            ListBox1.Items.Add(objProcss.ProcessName.ToString())
-            If String.Compare(objProcss.ProcessName, "listmanager", True) = 0 Then
-                objProcss.Kill()
+        For Each objProcess In Process.GetProcesses()
+            ListBox1.Items.Add(objProcess.ProcessName.ToString())
+            If String.Compare(objProcess.ProcessName, "listmanager", True) = 0 Then
+                objProcess.Kill()
             End If
-        Next objProcss
+        Next objProcess
         ' The form is disposed only after both helper tools have been ended.
         Me.Dispose()
     End Sub
@@ -377,9 +374,9 @@ Private Sub ChooseAListToolStripMenuItem_Click(ByVal sender As System.Object, By
         ' The name is matched without ".exe" and regardless of case. Each tick resets the Visible
         ' state of the dial buttons and outcome panel, which overrides any hiding done in the
         ' click handlers while Softphone runs.
-        Dim proceses() As Process = Process.GetProcessesByName("Softphone")
+        Dim processes() As Process = Process.GetProcessesByName("Softphone")
 
-        lblstatus.Text = If(proceses.Length > 0, "YES", "NO")
+        lblstatus.Text = If(processes.Length > 0, "YES", "NO")
         If lblstatus.Text = "YES" Then Call1.Visible = True
         If lblstatus.Text = "NO" Then Call1.Visible = False
         If lblstatus.Text = "YES" Then Call2.Visible = True
@@ -443,18 +440,18 @@ Private Sub ChooseAListToolStripMenuItem_Click(ByVal sender As System.Object, By
     Private Sub softphonewatch_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles softphonewatch.Tick
         On Error Resume Next
         Dim strINIFile As String = "c:\powerdialer\clicktocall\hangup.txt"
-        Dim s As String
+        Dim command As String
 
         ' hangup.txt is read as an INI file, with key "command" under [System]. It is deleted
         ' after each read so a request triggers only one hang-up. The match is case-sensitive on
         ' "hangup".
-        s = ReadINI("System", "command", strINIFile)
+        command = ReadINI("System", "command", strINIFile)
         Kill("c:\powerdialer\clicktocall\hangup.txt")
-        If s = "hangup" Then
+        If command = "hangup" Then
 
             Hangup.PerformClick()
         End If
-        s = ""
+        command = ""
 
     End Sub
 
@@ -481,7 +478,7 @@ Private Sub ChooseAListToolStripMenuItem_Click(ByVal sender As System.Object, By
         Dim FilterFld As String = "MERGECODES"
         ' "MMdd" gives the month and day as four digits, e.g. "0305" for the fifth of March, and
         ' LIKE '0305%' matches every MERGECODES value that begins with them. The year is ignored.
-        Dim auto10del As String = DateTimePicker1.Value.ToString("MMdd")
+        Dim monthDay As String = DateTimePicker1.Value.ToString("MMdd")
         Dim ObjCon As New OleDbConnection
         Try
             Dim ds As New DataSet
@@ -492,7 +489,7 @@ Private Sub ChooseAListToolStripMenuItem_Click(ByVal sender As System.Object, By
             ObjCon.Open()
             ds.Tables.Add(dt)
             da = New OleDbDataAdapter("Select * from contact1 where " & FilterFld & _
-            " like '" & auto10del & "%'", ObjCon)
+            " like '" & monthDay & "%'", ObjCon)
             da.Fill(dt)
             DataGridView1.DataSource = dt
             ObjCon.Close()
@@ -517,22 +514,22 @@ Private Sub ChooseAListToolStripMenuItem_Click(ByVal sender As System.Object, By
         ComboBox1.Visible = True
         ComboBox1.Items.Clear()
         ComboBox1.Text = ""
-        Dim test As String
+        Dim entry As String
         Dim connString As String = "Provider=Microsoft.Jet.OLEDB.4.0" & _
        ";Data Source=" & dataBase
         Dim conn As OleDbConnection = New OleDbConnection(connString)
         conn.Open()
         ' The same filter runs again to fill the combo. The combo follows reader order, because
         ' the grid sort below does not affect it.
-        Dim Sqlstatement As String = "Select * from contact1 where " & FilterFld & " like '" & auto10del & "%'"
+        Dim Sqlstatement As String = "Select * from contact1 where " & FilterFld & " like '" & monthDay & "%'"
         Dim cmd As OleDbCommand = New OleDbCommand(Sqlstatement, conn)
         Dim dr As OleDbDataReader = cmd.ExecuteReader()
         While dr.Read()
             ' Columns are read by position (51, 52, 2, 3, 4, 6, 0), so this line and the sort
             ' below depend on the column order of contact1. Adding or moving a column shifts every
             ' field.
-            test = dr(51).ToString & " " & dr(52).ToString & " " & dr(2).ToString & " " & dr(3).ToString & " " & dr(4).ToString & " (" & dr(6).ToString & ") " & dr(0).ToString
-            ComboBox1.Items.Add(test)
+            entry = dr(51).ToString & " " & dr(52).ToString & " " & dr(2).ToString & " " & dr(3).ToString & " " & dr(4).ToString & " (" & dr(6).ToString & ") " & dr(0).ToString
+            ComboBox1.Items.Add(entry)
         End While
         dr.Close()
         conn.Close()

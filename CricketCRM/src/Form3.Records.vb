@@ -1,10 +1,10 @@
 Partial Public Class Form3
     Sub load_data()
-        Dim x As String
-        x = "c:\powerdialer\bin\csvcrm.ini"
+        Dim crmfile As String
+        crmfile = "c:\powerdialer\bin\csvcrm.ini"
         ' The active contact list path comes from the settings file on every load, so switching
         ' lists only needs the setting changed and this method called again.
-        strFileName = ReadINI("System", "activelist", x)
+        strFileName = ReadINI("System", "activelist", crmfile)
         dataBase = strFileName
         Dim cn As New OleDb.OleDbConnection
         Try
@@ -208,9 +208,9 @@ Partial Public Class Form3
     Private Sub Form3_Disposed(sender As Object, e As System.EventArgs) Handles Me.Disposed
 
         On Error Resume Next
-        Dim x As String
-        x = "c:\powerdialer\bin\clickdialer.ini"
-        WriteINI("System", "usetel", "0", x)
+        Dim dialerfile As String
+        dialerfile = "c:\powerdialer\bin\clickdialer.ini"
+        WriteINI("System", "usetel", "0", dialerfile)
 
 
         ListBox1.Items.Clear()
@@ -258,19 +258,19 @@ Partial Public Class Form3
         smallpic.Visible = False
 
         On Error Resume Next
-        Dim x As String
+        Dim crmfile As String
 
 
-        x = "c:\powerdialer\bin\csvcrm.ini"
+        crmfile = "c:\powerdialer\bin\csvcrm.ini"
         ' The version is written before it is read back into VerNum below, so the title shows this
         ' value.
-        WriteINI("System", "version", "1.0.55", x)
+        WriteINI("System", "version", "1.0.55", crmfile)
 
-        Dim y As String = "c:\powerdialer\bin\clickdialer.ini"
+        Dim dialerfile As String = "c:\powerdialer\bin\clickdialer.ini"
         ' This flag stays at 1 while the form is open and is reset to 0 when the form is disposed.
-        WriteINI("System", "usetel", "1", y)
+        WriteINI("System", "usetel", "1", dialerfile)
 
-        Dim mapdocs As String = ReadINI("System", "map", x)
+        Dim mapdocs As String = ReadINI("System", "map", crmfile)
         If mapdocs = "" Then
             Button24.Visible = False
         End If
@@ -303,22 +303,22 @@ Partial Public Class Form3
             searchfor.Text = "LASTRESULT"
         End If
 
-        x = "c:\powerdialer\bin\csvcrm.ini"
-        savepampush = ReadINI("System", "savepam", x)
+        crmfile = "c:\powerdialer\bin\csvcrm.ini"
+        savepampush = ReadINI("System", "savepam", crmfile)
 
-        TextBox1.Text = ReadINI("System", "search", x)
-        searchfor.Text = ReadINI("System", "searchfor", x)
-        VerNum = ReadINI("System", "version", x)
-        user1.Text = ReadINI("System", "user1", x)
-        user2.Text = ReadINI("System", "user2", x)
-        user3.Text = ReadINI("System", "user3", x)
-        user4.Text = ReadINI("System", "user4", x)
-        user5.Text = ReadINI("System", "user5", x)
-        user6.Text = ReadINI("System", "user6", x)
-        user7.Text = ReadINI("System", "user7", x)
-        user8.Text = ReadINI("System", "user8", x)
-        user9.Text = ReadINI("System", "user9", x)
-        user10.Text = ReadINI("System", "user10", x)
+        TextBox1.Text = ReadINI("System", "search", crmfile)
+        searchfor.Text = ReadINI("System", "searchfor", crmfile)
+        VerNum = ReadINI("System", "version", crmfile)
+        user1.Text = ReadINI("System", "user1", crmfile)
+        user2.Text = ReadINI("System", "user2", crmfile)
+        user3.Text = ReadINI("System", "user3", crmfile)
+        user4.Text = ReadINI("System", "user4", crmfile)
+        user5.Text = ReadINI("System", "user5", crmfile)
+        user6.Text = ReadINI("System", "user6", crmfile)
+        user7.Text = ReadINI("System", "user7", crmfile)
+        user8.Text = ReadINI("System", "user8", crmfile)
+        user9.Text = ReadINI("System", "user9", crmfile)
+        user10.Text = ReadINI("System", "user10", crmfile)
 
         ' A missing setting leaves the label empty, and it gets the placeholder text, which the
         ' checks below treat as "field not in use".
@@ -457,8 +457,8 @@ Partial Public Class Form3
         End If
 
         ' Phone labels fall back to "Phone2:" and "Phone3:" when the settings leave them empty.
-        Label5.Text = ReadINI("System", "phone2", x)
-        Label11.Text = ReadINI("System", "phone3", x)
+        Label5.Text = ReadINI("System", "phone2", crmfile)
+        Label11.Text = ReadINI("System", "phone3", crmfile)
 
         If Label5.Text = "" Then
             Label5.Text = "Phone2:"
@@ -466,8 +466,8 @@ Partial Public Class Form3
         If Label11.Text = "" Then
             Label11.Text = "Phone3:"
         End If
-        usecustom = ReadINI("System", "showcustom", x)
-        callbacktime = ReadINI("System", "callbacktime", x)
+        usecustom = ReadINI("System", "showcustom", crmfile)
+        callbacktime = ReadINI("System", "callbacktime", crmfile)
 
         ' Only user1 decides the picture. bigpic is shown when user1 has no custom name, and
         ' smallpic when it does.

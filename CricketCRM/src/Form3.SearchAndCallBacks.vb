@@ -7,7 +7,7 @@ Partial Public Class Form3
         printapps.Visible = False
         Button23.Visible = False
 
-        Dim ff As String = Trim(searchfor.Text)
+        Dim FilterFld As String = Trim(searchfor.Text)
 
 
         Dim oleConnection As New OleDbConnection()
@@ -37,17 +37,17 @@ Partial Public Class Form3
                 ' MONTH and MONTH DAY search the derived CREATEBY and CREATEON columns. For
                 ' example, "03" finds every record whose result was set with the picker in March.
                 If Trim(searchfor.Text) = "MONTH" Then
-                    ff = "CREATEBY"
+                    FilterFld = "CREATEBY"
 
                 End If
                 If Trim(searchfor.Text) = "MONTH DAY" Then
 
-                    ff = "CREATEON"
+                    FilterFld = "CREATEON"
                 End If
 
                 ' A column name cannot be a parameter, so it is put inside brackets. Any "]" is
                 ' stripped so the text cannot close the bracket early.
-                oleDataAdapter = New OleDbDataAdapter("Select * from contact1 where [" & ff.Replace("]", "") & "] like ?", oleConnection)
+                oleDataAdapter = New OleDbDataAdapter("Select * from contact1 where [" & FilterFld.Replace("]", "") & "] like ?", oleConnection)
                 oleDataAdapter.SelectCommand.Parameters.AddWithValue("?", TextBox1.Text & "%")
 
             End If
@@ -75,12 +75,12 @@ Partial Public Class Form3
         datalistnow.Text = dataBase
         Button24.Visible = True
 
-        Dim check As String
+        Dim mapdocs As String
         Dim file As String = "c:\powerdialer\bin\csvcrm.ini"
-        check = ReadINI("System", "map", file)
+        mapdocs = ReadINI("System", "map", file)
 
         ' An empty "map" setting in the INI file hides Button24.
-        If check = "" Then
+        If mapdocs = "" Then
             Button24.Visible = False
 
         End If
@@ -220,14 +220,14 @@ Partial Public Class Form3
         End If
 
         LastTimetxt.Text = HR.Text & ":" & Min.Text & " " & AMPM.Text
-        Dim gg As String
-        gg = HR.Text & ":" & Min.Text & " " & AMPM.Text
+        Dim timeText As String
+        timeText = HR.Text & ":" & Min.Text & " " & AMPM.Text
         ' Convert.ToDateTime parses with the current culture. Text it cannot read throws here,
         ' before the Try below.
-        Dim k As Date = Convert.ToDateTime(gg)
+        Dim callBackTime As Date = Convert.ToDateTime(timeText)
         ' Appends the 24-hour time to the MMdd set by the picker. For 03/15 at 2:30 PM this gives
         ' "03151430", which Button9 later matches by its "0315" prefix.
-        MergeCode.Text = MergeCode.Text & k.ToString("HHmm")
+        MergeCode.Text = MergeCode.Text & callBackTime.ToString("HHmm")
 
         If LASTRESULT.Text = "" Then
 
@@ -244,23 +244,21 @@ Partial Public Class Form3
             Dim oleConnection As New OleDbConnection
             Try
 
-                Dim strSQL As String
-                strSQL = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + dataBase
-                Dim sqlcommand5 As New OleDbCommand()
-                oleConnection.ConnectionString = strSQL
-                sqlcommand5.Connection = oleConnection
+                Dim sqlcommand As New OleDbCommand()
+                oleConnection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + dataBase
+                sqlcommand.Connection = oleConnection
 
                 oleConnection.Open()
                 ' The parameters added below fill these ? placeholders strictly by position, so
                 ' the value array must stay in exactly this column order. There are 35
                 ' placeholders and 35 values, and CALLBACK.Text lands in CREATEAT. STATUS is
                 ' always written as the literal 'A'.
-                sqlcommand5.CommandText = "Update Contact1 set COMPANY=?, FIRSTNAME=?,LASTNAME=?,CONTACT=?,TITLE=?,WEBSITE=?,PHONE1=?,PHONE2=?,PHONE3=?,FAX=?,EMAIL=?,ADDRESS1=?,CITY=?,STATE=?,ZIP=?,ACCOUNTNO=?,LASTRESULT=?,NOTES=?,USER1=?,USER2=?,USER3=?,USER4=?,USER5=?,USER6=?,AGENT=?,MERGECODES=?,USER7=?,USER8=?,USER9=?,USER10=?,CREATEAT=?,LASTDATE=?,LASTTIME=?,STATUS='" & "A" & "',CREATEBY=?,CREATEON=?" & " where RECORDID=" & CInt(myid) & ""
+                sqlcommand.CommandText = "Update Contact1 set COMPANY=?, FIRSTNAME=?,LASTNAME=?,CONTACT=?,TITLE=?,WEBSITE=?,PHONE1=?,PHONE2=?,PHONE3=?,FAX=?,EMAIL=?,ADDRESS1=?,CITY=?,STATE=?,ZIP=?,ACCOUNTNO=?,LASTRESULT=?,NOTES=?,USER1=?,USER2=?,USER3=?,USER4=?,USER5=?,USER6=?,AGENT=?,MERGECODES=?,USER7=?,USER8=?,USER9=?,USER10=?,CREATEAT=?,LASTDATE=?,LASTTIME=?,STATUS='" & "A" & "',CREATEBY=?,CREATEON=?" & " where RECORDID=" & CInt(myid) & ""
                 For Each fieldValue As String In New String() {TextBox2.Text, TextBox3.Text, TextBox4.Text, TextBox5.Text, TextBox6.Text, TextBox7.Text, TextBox8.Text, TextBox9.Text, TextBox10.Text, TextBox11.Text, TextBox12.Text, TextBox13.Text, TextBox14.Text, TextBox15.Text, ZIP.Text, ACCNUM.Text, LASTRESULT.Text, Notes.Text, TextBox17.Text, TextBox18.Text, TextBox19.Text, TextBox20.Text, TextBox21.Text, TextBox22.Text, AgentTxT.Text, MergeCode.Text, TextBox23.Text, TextBox24.Text, TextBox25.Text, TextBox26.Text, CALLBACK.Text, LastDatetxt.Text, LastTimetxt.Text, createby.Text, createon.Text}
-                    sqlcommand5.Parameters.AddWithValue("?", fieldValue)
+                    sqlcommand.Parameters.AddWithValue("?", fieldValue)
                 Next
-                sqlcommand5.ExecuteNonQuery()
-                sqlcommand5.Dispose()
+                sqlcommand.ExecuteNonQuery()
+                sqlcommand.Dispose()
                 MsgBox("Record successfully updated.", MsgBoxStyle.Information, "Message")
                 oleConnection.Close()
 
@@ -306,12 +304,12 @@ Partial Public Class Form3
 
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         Panel1.Visible = False
-        Dim ff As String
-        ff = "MERGECODES"
+        Dim FilterFld As String
+        FilterFld = "MERGECODES"
         ' Setting the picker to now can raise ValueChanged, which rewrites MergeCode, LastDatetxt
         ' and CALLBACK and enables Button8.
         DateTimePicker1.Value = Now
-        Dim zz As String = (DateTimePicker1.Value.ToString("MMdd"))
+        Dim monthDay As String = DateTimePicker1.Value.ToString("MMdd")
 
         Dim oleConnection As New OleDbConnection()
         Try
@@ -327,7 +325,7 @@ Partial Public Class Form3
 
             ' Matches MERGECODES by today's month and day only, so a callback saved for the same
             ' date in any year is listed.
-            oleDataAdapter = New OleDbDataAdapter("Select * from contact1 where " & ff & " like '" & zz & "%'", oleConnection)
+            oleDataAdapter = New OleDbDataAdapter("Select * from contact1 where " & FilterFld & " like '" & monthDay & "%'", oleConnection)
             oleDataAdapter.Fill(oleDataTable)
             DataGridView1.DataSource = oleDataTable
             oleConnection.Close()
@@ -367,25 +365,25 @@ Partial Public Class Form3
         ComboBox1.Visible = True
         ComboBox1.Items.Clear()
         ComboBox1.Text = ""
-        Dim SN As String
+        Dim entry As String
 
-        Dim strCn As OleDbConnection
+        Dim conn As OleDbConnection
 
-        strCn = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + dataBase)
-        strCn.Open()
+        conn = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + dataBase)
+        conn.Open()
 
-        Dim sqlcmd As New OleDbCommand("Select * from contact1 where " & ff & " like '" & zz & "%'", strCn)
+        Dim sqlcmd As New OleDbCommand("Select * from contact1 where " & FilterFld & " like '" & monthDay & "%'", conn)
         Dim dr As OleDbDataReader
 
         dr = sqlcmd.ExecuteReader
 
         Do While dr.Read
             ' Columns are read by position, so this text depends on the column order of contact1.
-            SN = dr.Item(51).ToString & " " & dr.Item(52).ToString + " " + dr.Item(2).ToString + " " + dr.Item(3).ToString + " " + dr.Item(4).ToString + " " + "(" + dr.Item(6).ToString + ")" + " " + dr.Item(0).ToString
-            ComboBox1.Items.Add(SN)
+            entry = dr.Item(51).ToString & " " & dr.Item(52).ToString + " " + dr.Item(2).ToString + " " + dr.Item(3).ToString + " " + dr.Item(4).ToString + " " + "(" + dr.Item(6).ToString + ")" + " " + dr.Item(0).ToString
+            ComboBox1.Items.Add(entry)
         Loop
         dr.Close()
-        strCn.Close()
+        conn.Close()
         ' Sorts by the 45th grid column by position, not by name.
         DataGridView1.Sort(DataGridView1.Columns(44), System.ComponentModel.ListSortDirection.Ascending)
         printapps.Visible = True
