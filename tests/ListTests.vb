@@ -64,6 +64,13 @@ Public Class ListTests
         MouseOn(main, 2)
         Assert.Equal("ANN", main.TextBox3.Text)
         Assert.Equal("Record: 1 of 2", main.recCount1.Text)
+
+        ' A later search still shows and counts every record it finds.
+        main.searchfor.Text = "LASTNAME"
+        main.TextBox1.Text = ""
+        main.Button1.PerformClick()
+        Assert.Equal({"LEE", "RAY"}, Shown(main, "LASTNAME"))
+        Assert.Equal("Record: 2 of 2", main.recCount1.Text)
     End Sub
 
     <Fact>
