@@ -195,6 +195,15 @@ Public Class ListTests
         Assert.Equal({"BOB", "ANN"}, Shown(main, "FIRSTNAME"))
         Assert.Equal({"07/01/2026 03:00 PM  ANN LEE (555-123-4567) 1", "07/01/2026 09:00 AM  BOB RAY (555-222-3333) 2"}, main.ComboBox1.Items.Cast(Of String)())
         Assert.True(main.CBPanel.Visible)
+
+        ' A click on the blank row below the last record leaves the form on its record, and Show
+        ' All still shows and counts every record.
+        MouseOn(main, 2)
+        Assert.Equal("BOB", main.TextBox3.Text)
+        CType(Find(main, "Button3"), Button).PerformClick()
+        Pump()
+        Assert.Equal({"ANN", "BOB", "CY"}, Shown(main, "FIRSTNAME"))
+        Assert.Equal("Record: 2 of 3", main.recCount1.Text)
     End Sub
 
     <Fact>

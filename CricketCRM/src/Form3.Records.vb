@@ -593,6 +593,16 @@ Partial Public Class Form3
         DataGridView1.BindingContext = Nothing
     End Sub
 
+    ''' <summary>
+    ''' When the blank row becomes current while the last record already was, Mono's grid begins the
+    ''' new row twice and commits the first, and in a sorted call back list each commit begins it
+    ''' again without end. With the last record made current again first, it is begun once.
+    ''' </summary>
+    Private Sub DataGridView1_CurrentCellChanged(sender As Object, e As EventArgs) Handles DataGridView1.CurrentCellChanged
+        If DataGridView1.CurrentRow Is Nothing OrElse Not DataGridView1.CurrentRow.IsNewRow OrElse DataGridView1.NewRowIndex = 0 Then Exit Sub
+        If DataGridView1.RowCount = BindingContext(DataGridView1.DataSource).Count + 1 Then DataGridView1.CurrentCell = DataGridView1.Rows(DataGridView1.NewRowIndex - 1).Cells(DataGridView1.CurrentCell.ColumnIndex)
+    End Sub
+
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
 
         On Error Resume Next
