@@ -586,12 +586,19 @@ Partial Public Class Form3
     ''' </summary>
     Private Sub EndNewRow()
         If DataGridView1.DataSource Is Nothing Then Exit Sub
-        If DataGridView1.RowCount = BindingContext(DataGridView1.DataSource).Count + 1 Then Exit Sub
+        If GridShowsTable() Then Exit Sub
         DataGridView1.BindingContext = Nothing
-        If DataGridView1.RowCount = BindingContext(DataGridView1.DataSource).Count + 1 Then Exit Sub
+        If GridShowsTable() Then Exit Sub
         DataGridView1.CurrentCell = DataGridView1.Rows(DataGridView1.NewRowIndex).Cells(0)
         DataGridView1.BindingContext = Nothing
     End Sub
+
+    ''' <summary>
+    ''' Whether the grid shows just the bound table's rows and one blank row, so no new row is begun.
+    ''' </summary>
+    Private Function GridShowsTable() As Boolean
+        Return DataGridView1.RowCount = BindingContext(DataGridView1.DataSource).Count + 1
+    End Function
 
     ''' <summary>
     ''' When the blank row becomes current while the last record already was, Mono's grid begins the
@@ -600,7 +607,7 @@ Partial Public Class Form3
     ''' </summary>
     Private Sub DataGridView1_CurrentCellChanged(sender As Object, e As EventArgs) Handles DataGridView1.CurrentCellChanged
         If DataGridView1.CurrentRow Is Nothing OrElse Not DataGridView1.CurrentRow.IsNewRow OrElse DataGridView1.NewRowIndex = 0 Then Exit Sub
-        If DataGridView1.RowCount = BindingContext(DataGridView1.DataSource).Count + 1 Then DataGridView1.CurrentCell = DataGridView1.Rows(DataGridView1.NewRowIndex - 1).Cells(DataGridView1.CurrentCell.ColumnIndex)
+        If GridShowsTable() Then DataGridView1.CurrentCell = DataGridView1.Rows(DataGridView1.NewRowIndex - 1).Cells(DataGridView1.CurrentCell.ColumnIndex)
     End Sub
 
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
