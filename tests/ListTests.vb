@@ -64,6 +64,11 @@ Public Class ListTests
         MouseOn(main, 2)
         Assert.Equal("ANN", main.TextBox3.Text)
         Assert.Equal("Record: 1 of 2", main.recCount1.Text)
+        ' A record clicked next is shown, and no empty record is added to the table.
+        MouseOn(main, 1)
+        Assert.Equal("BOB", main.TextBox3.Text)
+        Assert.Equal(2, CType(main.DataGridView1.DataSource, DataTable).Rows.Count)
+        Assert.Equal(3, main.DataGridView1.RowCount)
 
         ' A later search still shows and counts every record it finds.
         main.searchfor.Text = "LASTNAME"
@@ -200,6 +205,9 @@ Public Class ListTests
         ' All still shows and counts every record.
         MouseOn(main, 2)
         Assert.Equal("BOB", main.TextBox3.Text)
+        ' The next click on a record shows it.
+        MouseOn(main, 1)
+        Assert.Equal("ANN", main.TextBox3.Text)
         CType(Find(main, "Button3"), Button).PerformClick()
         Pump()
         Assert.Equal({"ANN", "BOB", "CY"}, Shown(main, "FIRSTNAME"))

@@ -495,7 +495,7 @@ Partial Public Class Form3
     Private Sub DataGridView1_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
         counter = DataGridView1.CurrentRow.Index
         ' The grid's blank new-record row holds no record: the form stays on the record shown.
-        If DataGridView1.CurrentRow.IsNewRow Then Exit Sub
+        If e.RowIndex = DataGridView1.NewRowIndex Then Exit Sub
         Dim i As Integer
         With DataGridView1
             ' A negative row index means a header was clicked, so no record fields are loaded.
@@ -601,13 +601,13 @@ Partial Public Class Form3
     End Function
 
     ''' <summary>
-    ''' When the blank row becomes current while the last record already was, Mono's grid begins the
-    ''' new row twice and commits the first, and in a sorted call back list each commit begins it
-    ''' again without end. With the last record made current again first, it is begun once.
+    ''' When the grid's blank row is entered, Mono's grid goes on to begin a new row in the bound
+    ''' table; leaving that row then adds empty records, or, in a sorted list, ends the program. A
+    ''' refresh of the binding first lays the grid's rows out anew, so no row is begun and the last
+    ''' record becomes the current row.
     ''' </summary>
-    Private Sub DataGridView1_CurrentCellChanged(sender As Object, e As EventArgs) Handles DataGridView1.CurrentCellChanged
-        If DataGridView1.CurrentRow Is Nothing OrElse Not DataGridView1.CurrentRow.IsNewRow OrElse DataGridView1.NewRowIndex = 0 Then Exit Sub
-        If GridShowsTable() Then DataGridView1.CurrentCell = DataGridView1.Rows(DataGridView1.NewRowIndex - 1).Cells(DataGridView1.CurrentCell.ColumnIndex)
+    Private Sub DataGridView1_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellEnter
+        If e.RowIndex = DataGridView1.NewRowIndex AndAlso e.RowIndex > 0 AndAlso GridShowsTable() Then CType(BindingContext(DataGridView1.DataSource), CurrencyManager).Refresh()
     End Sub
 
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
