@@ -34,7 +34,6 @@ Partial Public Class Form3
     ''' </summary>
     Private Sub ListCallBacks(ByVal first As String, ByVal last As String, ByVal none As String)
         Try
-            EndNewRow()
             DataGridView1.DataSource = CallBacksBetween(first, last)
         Catch ex As Exception
             MsgBox(ex.Message)

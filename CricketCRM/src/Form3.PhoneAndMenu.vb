@@ -491,7 +491,6 @@ Private Sub ChooseAListToolStripMenuItem_Click(ByVal sender As System.Object, By
             da = New OleDbDataAdapter("Select * from contact1 where " & FilterFld & _
             " like '" & monthDay & "%'", ObjCon)
             da.Fill(dt)
-            EndNewRow()
             DataGridView1.DataSource = dt
             ObjCon.Close()
         Catch ex As Exception

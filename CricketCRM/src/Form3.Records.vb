@@ -24,7 +24,6 @@ Partial Public Class Form3
             sql = "Select * from contact1"
             adapter = New OleDb.OleDbDataAdapter(sql, cn)
             adapter.Fill(tables)
-            EndNewRow()
             ' Binding generates the grid columns in the order the query returns them, and the
             ' numbered column lines below rely on that order.
             DataGridView1.DataSource = tables
@@ -574,23 +573,6 @@ Partial Public Class Form3
 
         End With
 
-    End Sub
-
-    ''' <summary>
-    ''' A click on the grid's blank row begins a new row in the bound table, and under Mono the grid
-    ''' keeps that new-row state into the next DataSource: that table's last record is then taken
-    ''' for the blank row, neither shown nor counted. Only a binding made while the new row is
-    ''' current ends the state. So before each new DataSource, while the grid's rows are not the
-    ''' table's rows and one blank row, the grid is bound anew, which leaves just the table's rows,
-    ''' and if that was not enough, bound again with its last row current.
-    ''' </summary>
-    Private Sub EndNewRow()
-        If DataGridView1.DataSource Is Nothing Then Exit Sub
-        If GridShowsTable() Then Exit Sub
-        DataGridView1.BindingContext = Nothing
-        If GridShowsTable() Then Exit Sub
-        DataGridView1.CurrentCell = DataGridView1.Rows(DataGridView1.NewRowIndex).Cells(0)
-        DataGridView1.BindingContext = Nothing
     End Sub
 
     ''' <summary>

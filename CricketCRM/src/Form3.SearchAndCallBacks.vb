@@ -53,7 +53,6 @@ Partial Public Class Form3
             End If
 
             oleDataAdapter.Fill(oleDataTable)
-            EndNewRow()
             DataGridView1.DataSource = oleDataTable
             oleConnection.Close()
         Catch ex As Exception
@@ -328,7 +327,6 @@ Partial Public Class Form3
             ' date in any year is listed.
             oleDataAdapter = New OleDbDataAdapter("Select * from contact1 where " & FilterFld & " like '" & monthDay & "%'", oleConnection)
             oleDataAdapter.Fill(oleDataTable)
-            EndNewRow()
             DataGridView1.DataSource = oleDataTable
             oleConnection.Close()
         Catch ex As Exception
