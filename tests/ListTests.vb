@@ -89,6 +89,17 @@ Public Class ListTests
         Assert.Equal("HO", ReadINI("System", "search", Ini))
         Assert.Equal("LASTRESULT", ReadINI("System", "searchfor", Ini))
         Assert.Equal("Record: 1 of 1", main.recCount1.Text)
+
+        ' A click on the blank row of a search that finds nothing adds no row, and later searches
+        ' still show and count every record they find.
+        main.TextBox1.Text = "ZZZ"
+        main.Button1.PerformClick()
+        MouseOn(main, 0)
+        Assert.Equal(1, main.DataGridView1.RowCount)
+        main.TextBox1.Text = ""
+        main.Button1.PerformClick()
+        Assert.Equal({"ANN", "BOB"}, Shown(main, "FIRSTNAME"))
+        Assert.Equal("Record: 2 of 2", main.recCount1.Text)
     End Sub
 
     <Theory>

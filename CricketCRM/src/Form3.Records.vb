@@ -492,6 +492,15 @@ Partial Public Class Form3
     ''' row.
     ''' </summary>
     Private Sub DataGridView1_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        ' In an empty list Mono's grid begins a new row in the bound table after the blank row is
+        ' entered, whatever CellEnter does. It is cancelled here, after the grid's own work, and the
+        ' form stays as it was.
+        Dim rows = CType(BindingContext(DataGridView1.DataSource), CurrencyManager)
+        If rows.Count > CType(DataGridView1.DataSource, DataTable).Rows.Count Then
+            rows.CancelCurrentEdit()
+            rows.Refresh()
+            Exit Sub
+        End If
         counter = DataGridView1.CurrentRow.Index
         ' The grid's blank new-record row holds no record: the form stays on the record shown.
         If e.RowIndex = DataGridView1.NewRowIndex Then Exit Sub
@@ -586,10 +595,13 @@ Partial Public Class Form3
     ''' When the grid's blank row is entered, Mono's grid goes on to begin a new row in the bound
     ''' table; leaving that row then adds empty records, or, in a sorted list, ends the program. A
     ''' refresh of the binding first lays the grid's rows out anew, so no row is begun and the last
-    ''' record becomes the current row.
+    ''' record becomes the current row. In an empty list the row is begun all the same, and the
+    ''' grid then has no blank row: the refresh lays one out again, so no second row is begun and
+    ''' none is committed before CellClick cancels it.
     ''' </summary>
     Private Sub DataGridView1_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellEnter
-        If e.RowIndex = DataGridView1.NewRowIndex AndAlso e.RowIndex > 0 AndAlso GridShowsTable() Then CType(BindingContext(DataGridView1.DataSource), CurrencyManager).Refresh()
+        Dim rows = CType(BindingContext(DataGridView1.DataSource), CurrencyManager)
+        If (e.RowIndex = DataGridView1.NewRowIndex AndAlso e.RowIndex > 0 AndAlso GridShowsTable()) OrElse DataGridView1.RowCount = rows.Count Then rows.Refresh()
     End Sub
 
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
