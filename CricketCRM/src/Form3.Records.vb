@@ -585,23 +585,17 @@ Partial Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' Whether the grid shows just the bound table's rows and one blank row, so no new row is begun.
-    ''' </summary>
-    Private Function GridShowsTable() As Boolean
-        Return DataGridView1.RowCount = BindingContext(DataGridView1.DataSource).Count + 1
-    End Function
-
-    ''' <summary>
-    ''' When the grid's blank row is entered, Mono's grid goes on to begin a new row in the bound
-    ''' table; leaving that row then adds empty records, or, in a sorted list, ends the program. A
-    ''' refresh of the binding first lays the grid's rows out anew, so no row is begun and the last
-    ''' record becomes the current row. In an empty list the row is begun all the same, and the
-    ''' grid then has no blank row: the refresh lays one out again, so no second row is begun and
-    ''' none is committed before CellClick cancels it.
+    ''' When the grid's blank row is entered, and the grid shows just the bound table's rows and
+    ''' that one blank row, Mono's grid goes on to begin a new row in the bound table; leaving that
+    ''' row then adds empty records, or, in a sorted list, ends the program. A refresh of the binding
+    ''' first lays the grid's rows out anew, so no row is begun and the last record becomes the
+    ''' current row. In an empty list the row is begun all the same, and the grid then has no blank
+    ''' row: the refresh lays one out again, so no second row is begun and none is committed before
+    ''' CellClick cancels it.
     ''' </summary>
     Private Sub DataGridView1_CellEnter(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellEnter
         Dim rows = CType(BindingContext(DataGridView1.DataSource), CurrencyManager)
-        If (e.RowIndex = DataGridView1.NewRowIndex AndAlso e.RowIndex > 0 AndAlso GridShowsTable()) OrElse DataGridView1.RowCount = rows.Count Then rows.Refresh()
+        If (e.RowIndex = DataGridView1.NewRowIndex AndAlso e.RowIndex > 0 AndAlso DataGridView1.RowCount = rows.Count + 1) OrElse DataGridView1.RowCount = rows.Count Then rows.Refresh()
     End Sub
 
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
